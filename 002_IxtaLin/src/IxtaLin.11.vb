@@ -1,0 +1,461 @@
+Imports PdfSharp
+Imports PdfSharp.Drawing
+Imports PdfSharp.Pdf
+Imports System.Net.Mail
+Imports System.Data.OleDb
+Imports System.Drawing.Printing
+
+Partial Public Class IxtaLin
+    Inherits Form
+
+
+    Private Sub sr_odl_odw_rury_TextChanged(sender As Object, e As EventArgs) Handles sr_odl_odw_rury.TextChanged
+        ' Runs only in mode 1. The distance must be positive and the count numeric; otherwise the
+        ' length falls back to "0". Example: 5 × 12 × 2 = 120.
+        If ComboBox1.SelectedIndex = 1 And Val(sr_odl_odw_rury.Text) > 0 And IsNumeric(il_odwiertow_rury.Text) Then
+            dl_rur_rozejsc.Text = il_odwiertow_rury.Text * Val(sr_odl_odw_rury.Text) * 2
+        Else
+            dl_rur_rozejsc.Text = "0"
+        End If
+
+        ' When none of these conditions hold, poj_glikolu_rury keeps its previous value here. The
+        ' radio-button handlers reset it to "0" instead.
+        If ComboBox1.SelectedIndex = 1 And Val(dl_rur_rozejsc.Text) > 0 And RadioButton9.Checked Then
+            If Not String.IsNullOrEmpty(glikol_rury40.Text) Then
+
+                ' The strings are multiplied by implicit culture-aware conversion. The factor is
+                ' only checked for being non-empty, so non-numeric text throws
+                ' InvalidCastException.
+                poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury40.Text
+            End If
+        ElseIf ComboBox1.SelectedIndex = 1 And Val(dl_rur_rozejsc.Text) > 0 And RadioButton10.Checked Then
+            If Not String.IsNullOrEmpty(glikol_rury50.Text) Then
+
+                poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury50.Text
+            End If
+        End If
+
+    End Sub
+
+
+    Private Sub RadioButton9_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton9.CheckedChanged
+        ' Selecting the 40 size copies its size label and unit resistance. The glycol volume is
+        ' recalculated only in mode 1 with a positive length; otherwise it is reset to "0".
+        sr_rury_rozejsc.Text = sr_rury40.Text & "x" & gr_rury40.Text
+        opor_jedn_rury.Text = opor40_rury.Text
+
+        If ComboBox1.SelectedIndex = 1 And Val(dl_rur_rozejsc.Text) > 0 Then
+            If Not String.IsNullOrEmpty(glikol_rury40.Text) Then
+
+                poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury40.Text
+            End If
+
+        Else
+            poj_glikolu_rury.Text = "0"
+        End If
+    End Sub
+
+    Private Sub RadioButton12_CheckedChanged(sender As Object, e As EventArgs)
+        sr_rury_rozejsc.Text = sr_rury45.Text & "x" & gr_rury45.Text
+        opor_jedn_rury.Text = opor45_rury.Text
+        If ComboBox1.SelectedIndex = 1 And Val(dl_rur_rozejsc.Text) > 0 Then
+            If Not String.IsNullOrEmpty(glikol_rury45.Text) Then
+
+                poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury45.Text
+            End If
+
+        Else
+            poj_glikolu_rury.Text = "0"
+        End If
+
+    End Sub
+
+    Private Sub RadioButton10_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton10.CheckedChanged
+        sr_rury_rozejsc.Text = sr_rury50.Text & "x" & gr_rury50.Text
+        opor_jedn_rury.Text = opor50_rury.Text
+        If ComboBox1.SelectedIndex = 1 And Val(dl_rur_rozejsc.Text) > 0 Then
+            If Not String.IsNullOrEmpty(glikol_rury50.Text) Then
+
+                poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury50.Text
+            End If
+
+        Else
+            poj_glikolu_rury.Text = "0"
+        End If
+    End Sub
+
+
+    Private Sub sr_rury_rozejsc_TextChanged(sender As Object, e As EventArgs) Handles sr_rury_rozejsc.TextChanged
+        wydruk_sr_rury_rozdz.Text = sr_rury_rozejsc.Text
+    End Sub
+
+    Private Sub opor40_rury_Click(sender As Object, e As EventArgs) Handles opor40_rury.TextChanged
+        opor_jedn_rury.Text = opor40_rury.Text
+    End Sub
+
+    Private Sub opor45_rury_Click(sender As Object, e As EventArgs)
+        opor_jedn_rury.Text = opor45_rury.Text
+    End Sub
+
+    Private Sub opor50_rury_Click(sender As Object, e As EventArgs) Handles opor50_rury.TextChanged
+        opor_jedn_rury.Text = opor50_rury.Text
+
+    End Sub
+
+    ''' <summary>
+    ''' Refreshes the size label only while the 40 size is selected, so editing another size's data
+    ''' does not change the active choice.
+    ''' </summary>
+    Private Sub gr_rury40_Click(sender As Object, e As EventArgs) Handles gr_rury40.TextChanged
+        If RadioButton9.Checked = True Then
+            sr_rury_rozejsc.Text = sr_rury40.Text & "x" & gr_rury40.Text
+            opor_jedn_rury.Text = opor40_rury.Text
+        End If
+    End Sub
+
+    Private Sub gr_rury45_Click(sender As Object, e As EventArgs)
+        If RadioButton12.Checked = True Then
+            sr_rury_rozejsc.Text = sr_rury45.Text & "x" & gr_rury45.Text
+            opor_jedn_rury.Text = opor45_rury.Text
+        End If
+    End Sub
+
+    Private Sub gr_rury50_Click(sender As Object, e As EventArgs) Handles gr_rury50.TextChanged
+        If RadioButton10.Checked = True Then
+            sr_rury_rozejsc.Text = sr_rury50.Text & "x" & gr_rury50.Text
+            opor_jedn_rury.Text = opor50_rury.Text
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Only digits and backspace (code 8) are accepted, so the maximum distance is always a whole
+    ''' number.
+    ''' </summary>
+    Private Sub max_odl_odw_rury_KeyPress(sender As Object, e As KeyPressEventArgs) Handles max_odl_odw_rury.KeyPress
+        If Asc(e.KeyChar) = 8 Then
+            e.KeyChar = e.KeyChar
+            Exit Sub
+        End If
+
+        If Char.IsDigit(e.KeyChar) = False Then e.Handled = True : Beep()
+
+    End Sub
+
+    Private Sub max_odl_odw_rury_TextChanged(sender As Object, e As EventArgs) Handles max_odl_odw_rury.TextChanged
+        If Not String.IsNullOrEmpty(opor_jedn_rury.Text) And Not String.IsNullOrEmpty(max_odl_odw_rury.Text) Then
+            ' Resistance of the farthest run = max distance × unit resistance × 2. Example: 30 ×
+            ' 150 × 2 = 9000.
+            opor_rury_najniek.Text = max_odl_odw_rury.Text * opor_jedn_rury.Text * 2
+        End If
+    End Sub
+
+    Private Sub opor_jedn_rury_Click(sender As Object, e As EventArgs) Handles opor_jedn_rury.TextChanged
+        ' Mode 0 has no connecting-pipe resistance, so it is forced to "0".
+        If ComboBox1.SelectedIndex = 0 Then
+            opor_rury_najniek.Text = "0"
+            Exit Sub
+        End If
+
+        ' Val on opor_jedn_rury ignores a decimal comma ("1,5" becomes 1). The implicit conversion
+        ' in max_odl_odw_rury_TextChanged follows the culture, so the two paths can disagree.
+        If Val(max_odl_odw_rury.Text) > 0 Then
+            opor_rury_najniek.Text = max_odl_odw_rury.Text * Val(opor_jedn_rury.Text) * 2
+
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Writing "0" into this box from its own TextChanged raises the event once more. The second
+    ''' pass sees the same text, so Text does not change again and the recursion stops.
+    ''' </summary>
+    Private Sub opor_rury_najniek_Click(sender As Object, e As EventArgs) Handles opor_rury_najniek.TextChanged
+
+        If ComboBox1.SelectedIndex = 0 Then
+            opor_rury_najniek.Text = "0"
+            Exit Sub
+        Else
+            ' Divides by 10000 to get m H2O, so 9000 becomes 0.9.
+            opor_rury_mh2o.Text = opor_rury_najniek.Text / 10000
+        End If
+
+    End Sub
+
+    Private Sub dl_rur_rozejsc_Click(sender As Object, e As EventArgs) Handles dl_rur_rozejsc.TextChanged
+        wydruk_dl_rur_rozejsc_rozdz.Text = dl_rur_rozejsc.Text
+    End Sub
+
+    Private Sub glikol_inne_TextChanged(sender As Object, e As KeyPressEventArgs) Handles poj_glikolu_inne.KeyPress
+        Dim Pozycja As Integer
+        Dim tekst As String = poj_glikolu_inne.Text
+        Pozycja = InStr(1, tekst, ",")
+        If Pozycja Then
+            Mid(tekst, Pozycja, 1) = "."
+        End If
+
+        ' Digits, backspace and comma pass through. A period is refused, so decimals must be typed
+        ' with a comma.
+        If (e.KeyChar >= "0" And e.KeyChar <= "9") Then
+            e.KeyChar = e.KeyChar
+        ElseIf (Asc(e.KeyChar) = 8) Then
+            e.KeyChar = e.KeyChar
+        ElseIf (e.KeyChar = ","c) Then
+            e.KeyChar = ","c
+        ElseIf (e.KeyChar = ".") Then
+            e.Handled = True
+            Beep()
+        Else
+            e.Handled = True
+            Beep()
+        End If
+
+    End Sub
+
+
+    Private Sub glikol_poj_TextChanged(sender As Object, e As EventArgs)
+        If ComboBox1.SelectedIndex = 0 Then
+            glikol_pion.Text = "0"
+            poj_glikolu_rury.Text = "0"
+            If opor_podl_mh20.Text <> "" And opor_kolektora_mh2_poz.Text <> "" And glikol_poj.Text <> "" And poj_glikolu_poz.Text <> "" Then
+
+                ' Math.Round with no mode rounds a midpoint to the even digit, so a glycol total
+                ' of 2.5 shows as 2. Decimal.Parse reads the current culture's separator and
+                ' throws on non-numeric text that is not empty.
+                opory_razem_mh2o.Text = Math.Round(Decimal.Parse(opor_podl_mh20.Text) + Decimal.Parse(opor_kolektora_mh2_poz.Text), 2)
+                glikol_razem.Text = Math.Round(Decimal.Parse(glikol_poj.Text) + Decimal.Parse(poj_glikolu_poz.Text), 0)
+
+            End If
+        End If
+        If ComboBox1.SelectedIndex = 1 Then
+            poj_glikolu_poz.Text = "0"
+            If opor_podl_mh20.Text <> "" And opor_kolektor_mh2o_pion.Text <> "" And opor_rury_mh2o.Text <> "" And glikol_poj.Text <> "" And glikol_pion.Text <> "" And poj_glikolu_rury.Text <> "" Then
+
+
+                opory_razem_mh2o.Text = Math.Round(Decimal.Parse(opor_podl_mh20.Text) + Decimal.Parse(opor_kolektor_mh2o_pion.Text) + Decimal.Parse(opor_rury_mh2o.Text), 2)
+                glikol_razem.Text = Math.Round(Decimal.Parse(glikol_poj.Text) + Decimal.Parse(glikol_pion.Text) + Decimal.Parse(poj_glikolu_rury.Text), 0)
+
+            End If
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' In mode 0, glikol_pion and poj_glikolu_rury are zeroed first. Their own TextChanged handlers
+    ''' then run the three-part sum, and the mode-0 sum below overwrites it. Keep this order, or the
+    ''' three-part total is what remains.
+    ''' </summary>
+    Private Sub glikol_poz_TextChanged(sender As Object, e As EventArgs) Handles poj_glikolu_poz.TextChanged
+        If ComboBox1.SelectedIndex = 0 Then
+            glikol_pion.Text = "0"
+            poj_glikolu_rury.Text = "0"
+            If opor_podl_mh20.Text <> "" And opor_kolektora_mh2_poz.Text <> "" And glikol_poj.Text <> "" And poj_glikolu_poz.Text <> "" Then
+
+                opory_razem_mh2o.Text = Math.Round(Decimal.Parse(opor_podl_mh20.Text) + Decimal.Parse(opor_kolektora_mh2_poz.Text), 2)
+                glikol_razem.Text = Math.Round(Decimal.Parse(glikol_poj.Text) + Decimal.Parse(poj_glikolu_poz.Text), 0)
+
+            End If
+        Else
+            poj_glikolu_poz.Text = "0"
+            If opor_podl_mh20.Text <> "" And opor_kolektor_mh2o_pion.Text <> "" And opor_rury_mh2o.Text <> "" And glikol_poj.Text <> "" And glikol_pion.Text <> "" And poj_glikolu_rury.Text <> "" Then
+
+                opory_razem_mh2o.Text = Math.Round(Decimal.Parse(opor_podl_mh20.Text) + Decimal.Parse(opor_kolektor_mh2o_pion.Text) + Decimal.Parse(opor_rury_mh2o.Text), 2)
+                glikol_razem.Text = Math.Round(Decimal.Parse(glikol_poj.Text) + Decimal.Parse(glikol_pion.Text) + Decimal.Parse(poj_glikolu_rury.Text), 0)
+
+            End If
+        End If
+        ' Re-runs the full total, unit conversion and printout copy after every change of the
+        ' horizontal volume.
+        Button14.PerformClick()
+    End Sub
+
+    Private Sub glikol_pion_TextChanged(sender As Object, e As EventArgs) Handles glikol_pion.TextChanged
+        If opor_podl_mh20.Text <> "" And opor_kolektor_mh2o_pion.Text <> "" And opor_rury_mh2o.Text <> "" And glikol_poj.Text <> "" And glikol_pion.Text <> "" And poj_glikolu_rury.Text <> "" Then
+
+            opory_razem_mh2o.Text = Math.Round(Decimal.Parse(opor_podl_mh20.Text) + Decimal.Parse(opor_kolektor_mh2o_pion.Text) + Decimal.Parse(opor_rury_mh2o.Text), 2)
+            glikol_razem.Text = Math.Round(Decimal.Parse(glikol_poj.Text) + Decimal.Parse(glikol_pion.Text) + Decimal.Parse(poj_glikolu_rury.Text), 0)
+
+        End If
+
+    End Sub
+
+    Private Sub poj_glikolu_rury_TextChanged(sender As Object, e As EventArgs) Handles poj_glikolu_rury.TextChanged
+        If opor_podl_mh20.Text <> "" And IsNumeric(opor_kolektor_mh2o_pion.Text) And opor_rury_mh2o.Text <> "" And glikol_poj.Text <> "" And glikol_pion.Text <> "" And poj_glikolu_rury.Text <> "" Then
+            ' Vertical collector value = depth × unit resistance × 2, then divided by 10000.
+            ' Example: 100 × 120 × 2 = 24000, which gives 2.4. Only opor_kolektor_mh2o_pion is
+            ' checked as numeric; the depth and unit resistance are not.
+            opor_jedna_ururka_pion.Text = gleb_odwiertu_pion.Text * opor_ururka_pion.Text * 2
+            opor_kolektor_mh2o_pion.Text = opor_jedna_ururka_pion.Text / 10000
+            opory_razem_mh2o.Text = Math.Round(Decimal.Parse(opor_podl_mh20.Text) + Decimal.Parse(opor_kolektor_mh2o_pion.Text) + Decimal.Parse(opor_rury_mh2o.Text), 2)
+            glikol_razem.Text = Math.Round(Decimal.Parse(glikol_poj.Text) + Decimal.Parse(glikol_pion.Text) + Decimal.Parse(poj_glikolu_rury.Text), 0)
+        End If
+
+    End Sub
+
+    Private Sub opory_inne_mh2o_TextChanged(sender As Object, e As KeyPressEventArgs) Handles opory_inne_mh2o.KeyPress
+        Dim Pozycja As Integer
+        Dim tekst As String = opory_inne_mh2o.Text
+        Pozycja = InStr(1, tekst, ",")
+        If Pozycja Then
+            Mid(tekst, Pozycja, 1) = "."
+        End If
+
+        If (e.KeyChar >= "0" And e.KeyChar <= "9") Then
+            e.KeyChar = e.KeyChar
+        ElseIf (Asc(e.KeyChar) = 8) Then
+            e.KeyChar = e.KeyChar
+        ElseIf (e.KeyChar = ","c) Then
+            e.KeyChar = ","c
+        ElseIf (e.KeyChar = ".") Then
+            e.Handled = True
+            Beep()
+        Else
+            e.Handled = True
+            Beep()
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Setting opory_inne_mh2o to "0" runs its TextChanged zero branch, when the text actually
+    ''' changes. That branch copies the Pa and kPa totals as they stand before the conversions
+    ''' further down update them.
+    ''' </summary>
+    Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
+        opory_inne_mh2o.Text = "0"
+        If ComboBox1.SelectedIndex = 0 Then
+
+            glikol_pion.Text = "0"
+            poj_glikolu_rury.Text = "0"
+
+            If opor_podl_mh20.Text <> "" And opor_kolektora_mh2_poz.Text <> "" And glikol_poj.Text <> "" And poj_glikolu_poz.Text <> "" Then
+
+                opory_razem_mh2o.Text = Math.Round(Decimal.Parse(opor_podl_mh20.Text) + Decimal.Parse(opor_kolektora_mh2_poz.Text), 2)
+                glikol_razem.Text = Math.Round(Decimal.Parse(glikol_poj.Text) + Decimal.Parse(poj_glikolu_poz.Text), 0)
+            End If
+        Else
+            poj_glikolu_poz.Text = "0"
+            If opor_podl_mh20.Text <> "" And IsNumeric(opor_kolektor_mh2o_pion.Text) And opor_rury_mh2o.Text <> "" And glikol_poj.Text <> "" And glikol_pion.Text <> "" And poj_glikolu_rury.Text <> "" Then
+
+                opory_razem_mh2o.Text = Math.Round(Decimal.Parse(opor_podl_mh20.Text) + Decimal.Parse(opor_kolektor_mh2o_pion.Text) + Decimal.Parse(opor_rury_mh2o.Text), 2)
+                glikol_razem.Text = Math.Round(Decimal.Parse(glikol_poj.Text) + Decimal.Parse(glikol_pion.Text) + Decimal.Parse(poj_glikolu_rury.Text), 0)
+            End If
+        End If
+
+        If opory_razem_mh2o.Text <> "" Then
+            ' 1 m H2O = 9806.65 Pa. For example, 2.4 m H2O gives 23535.96 Pa and then 23.54 kPa.
+            opory_razem_pa.Text = Math.Round(opory_razem_mh2o.Text * 9806.65, 2)
+        End If
+
+        If opory_razem_pa.Text <> "" Then
+            opory_razem_kpa.Text = Math.Round(opory_razem_pa.Text / 1000, 2)
+        End If
+
+        If opory_razem_mh2o.Text <> "" Then
+            opory_razem_mbar.Text = Math.Round(opory_razem_mh2o.Text * 1000, 0)
+        End If
+
+        If przeplyw_m3.Text <> "" Then
+            ' Multiplies by 1000 to turn m³ into litres, and the division by 60 below gives a
+            ' per-minute value. Example: 1.2 becomes 1200, then 20.
+            przeplyw_razem.Text = przeplyw_m3.Text * 1000
+
+        End If
+        ' This copies the total without the extra volume. Its TextChanged then shows Button20 in
+        ' green.
+        glikol_razem_z_inne.Text = glikol_razem.Text
+        wydruk_przeplyw_l.Text = przeplyw_razem.Text
+        If przeplyw_razem.Text <> "" Then
+
+            wydruk_przeplyw_l_min.Text = Math.Round(przeplyw_razem.Text / 60, 2)
+        End If
+        wydruk_mh2o.Text = opory_razem_mh2o.Text
+        wydruk_pa.Text = opory_razem_pa.Text
+        wydruk_kpa.Text = opory_razem_kpa.Text
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Button20 appears on any change of the total, including a change to an empty string.
+    ''' </summary>
+    Private Sub glikol_razem_z_inne_TextChanged(sender As Object, e As EventArgs) Handles glikol_razem_z_inne.TextChanged
+        wydruk_ile_glikolu.Text = glikol_razem_z_inne.Text
+        Button20.Visible = True
+        Button20.BackColor = Color.Green
+
+    End Sub
+
+    Private Sub Button20_Click(sender As Object, e As EventArgs) Handles Button20.Click
+        TabControl1.SelectedTab = tab_main_wydruk
+    End Sub
+
+    Private Sub glikol_razem_TextChanged(sender As Object, e As EventArgs) Handles glikol_razem.TextChanged
+        wydruk_ile_glikolu.Text = glikol_razem.Text
+        ' Val reads only "." as a decimal point, so an extra of "2,5" adds 2 here.
+        ' poj_glikolu_inne_TextChanged parses the same text by culture.
+        glikol_razem_z_inne.Text = Val(glikol_razem.Text) + Val(poj_glikolu_inne.Text)
+
+    End Sub
+
+    Private Sub poj_glikolu_inne_TextChanged(sender As Object, e As EventArgs) Handles poj_glikolu_inne.TextChanged
+
+        Dim liczba1, liczba2 As String
+
+        liczba1 = poj_glikolu_inne.Text
+        liczba2 = glikol_razem.Text
+
+        ' The added volume is used only when positive. Decimal.Parse of glikol_razem throws while
+        ' that total is still empty.
+        If Val(poj_glikolu_inne.Text) > 0 Then
+            glikol_razem_z_inne.Text = Decimal.Parse(liczba1) + Decimal.Parse(liczba2)
+        ElseIf Val(poj_glikolu_inne.Text) = 0 Then
+            glikol_razem_z_inne.Text = glikol_razem.Text
+        End If
+    End Sub
+
+    Private Sub opory_inne_mh2o_TextChanged(sender As Object, e As EventArgs) Handles opory_inne_mh2o.TextChanged
+        Dim liczba1, liczba2 As String
+
+        liczba1 = opory_inne_mh2o.Text
+        liczba2 = opory_razem_mh2o.Text
+
+        ' An extra above zero is added to the current total and converted to Pa and kPa. Zero
+        ' instead recomputes the base totals and copies them unchanged.
+        If Val(opory_inne_mh2o.Text) > 0 Then
+            opory_razem_mh2o_z_inne.Text = Decimal.Parse(liczba2) + Decimal.Parse(liczba1)
+            opory_razem_pa_z_inne.Text = Math.Round(opory_razem_mh2o_z_inne.Text * 9806.65, 2)
+            opory_razem_kpa_z_inne.Text = Math.Round(opory_razem_pa_z_inne.Text / 1000, 2)
+            ' Overwrites the mbar value set in Button14_Click so that it includes the extra
+            ' resistance.
+            opory_razem_mbar.Text = Math.Round(opory_razem_mh2o_z_inne.Text * 1000, 0)
+        ElseIf Val(opory_inne_mh2o.Text) = 0 Then
+            opory_razem_mh2o_z_inne.Text = opory_razem_mh2o.Text
+            opory_razem_pa_z_inne.Text = opory_razem_pa.Text
+            opory_razem_kpa_z_inne.Text = opory_razem_kpa.Text
+            If ComboBox1.SelectedIndex = 0 Then
+                glikol_pion.Text = "0"
+                poj_glikolu_rury.Text = "0"
+                If opor_podl_mh20.Text <> "" And opor_kolektora_mh2_poz.Text <> "" Then
+                    opory_razem_mh2o.Text = Math.Round(Decimal.Parse(opor_podl_mh20.Text) + Decimal.Parse(opor_kolektora_mh2_poz.Text), 2)
+                End If
+                If glikol_poj.Text <> "" And poj_glikolu_poz.Text <> "" Then
+                    glikol_razem.Text = Math.Round(Decimal.Parse(glikol_poj.Text) + Decimal.Parse(poj_glikolu_poz.Text), 0)
+                End If
+            Else
+                poj_glikolu_poz.Text = "0"
+                If opor_podl_mh20.Text <> "" And opor_kolektor_mh2o_pion.Text <> "" And opor_rury_mh2o.Text <> "" Then
+                    opory_razem_mh2o.Text = Math.Round(Decimal.Parse(opor_podl_mh20.Text) + Decimal.Parse(opor_kolektor_mh2o_pion.Text) + Decimal.Parse(opor_rury_mh2o.Text), 2)
+                End If
+                If glikol_poj.Text <> "" And glikol_pion.Text <> "" And poj_glikolu_rury.Text <> "" Then
+                    glikol_razem.Text = Math.Round(Decimal.Parse(glikol_poj.Text) + Decimal.Parse(glikol_pion.Text) + Decimal.Parse(poj_glikolu_rury.Text), 0)
+                End If
+            End If
+            If opory_razem_mh2o.Text <> "" Then
+                opory_razem_mbar.Text = Math.Round(opory_razem_mh2o.Text * 1000, 0)
+            End If
+        End If
+        wydruk_mh2o_inne.Text = opory_razem_mh2o_z_inne.Text
+        wydruk_pa_inne.Text = opory_razem_pa_z_inne.Text
+        wydruk_kpa_inne.Text = opory_razem_kpa_z_inne.Text
+    End Sub
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class IxtaLin
+    Inherits System.Windows.Forms.Form
+
+End Class
