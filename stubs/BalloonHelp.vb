@@ -20,7 +20,8 @@ Public Class BalloonHelp
     ' initialDelay and reshowDelay go to the ToolTip; the trailing options of the original are taken and not used.
     Public Sub Show(ByVal control As Control, ByVal text As String, ByVal title As String, ByVal backColour As Color, ByVal textColour As Color, ByVal icon As BalloonIcon, ByVal duration As Integer, ByVal initialDelay As Integer, ByVal reshowDelay As Integer, ByVal ParamArray options() As Boolean)
         Dim tip As New ToolTip With {.IsBalloon = True, .ToolTipTitle = title, .ToolTipIcon = CType(icon, ToolTipIcon), .BackColor = backColour, .ForeColor = textColour, .InitialDelay = initialDelay, .ReshowDelay = reshowDelay}
-        tip.Show(text, control, control.Width \ 2, control.Height \ 2, duration)
+        ' A control that is not on screen yet has no window to point at.
+        If control.IsHandleCreated AndAlso control.FindForm() IsNot Nothing Then tip.Show(text, control, control.Width \ 2, control.Height \ 2, duration)
     End Sub
 
 End Class

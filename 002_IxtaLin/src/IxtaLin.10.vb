@@ -20,7 +20,7 @@ Partial Public Class IxtaLin
         End If
     End Sub
 
-    Private Sub gr_poz1_45_Click(sender As Object, e As EventArgs)
+    Private Sub gr_poz1_45_Click(sender As Object, e As EventArgs) Handles gr_poz1_45.TextChanged
         If ComboBox1.SelectedIndex = 0 And Val(opory_roznica_temp.Text) > 0 Then
             sr_wew_poz45.Text = (sr_zew_poz45.Text - (2 * Val(gr_poz1_45.Text))) / 1000
         End If
@@ -79,7 +79,7 @@ Partial Public Class IxtaLin
     ''' Works only while tab_main_opory is the selected tab, and fills the volume only when
     ''' ComboBox1 is at index 1.
     ''' </summary>
-    Private Sub tab_main_opory_Click(sender As Object, e As EventArgs)
+    Private Sub tab_main_opory_Click(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
         If TabControl1.SelectedTab Is tab_main_opory Then
             Dim rm As ResourceManager = New ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly())
             Dim resources As ResourceSet = rm.GetResourceSet(My.Application.UICulture, True, True)
@@ -164,7 +164,7 @@ Partial Public Class IxtaLin
         glikol_poz40.Text = Math.Round(((3.14159 * (sr_wew_poz40.Text ^ 2)) / 4) * 1000, 2)
     End Sub
 
-    Private Sub sr_wew_poz45_TextChanged(sender As Object, e As EventArgs)
+    Private Sub sr_wew_poz45_TextChanged(sender As Object, e As EventArgs) Handles sr_wew_poz45.TextChanged
         Dim liczba5 As Decimal
         liczba5 = Math.Round(0.000001 / sr_wew_poz45.Text, 5)
         chrop_poz45.Text = liczba5
@@ -202,7 +202,7 @@ Partial Public Class IxtaLin
         re_poz50.Text = Math.Round(((sr_wew_poz50.Text * przepl_poz50.Text) / Val(opory_glikol_lep.Text)), 0)
     End Sub
 
-    Private Sub re_poz25_TextChanged(sender As Object, e As EventArgs)
+    Private Sub re_poz25_TextChanged(sender As Object, e As EventArgs) Handles re_poz25.TextChanged
         ' Explicit approximation of the Colebrook relation, with chrop as relative roughness and
         ' re as the Reynolds number. The result is squared, so the sign of the 2·log term does not
         ' matter. Example: chrop 0.00004 and re 2777 give about 0.0444. re must be a positive
@@ -218,7 +218,7 @@ Partial Public Class IxtaLin
         l_poz40.Text = Math.Round(1 / ((2 * (Math.Log10((chrop_poz40.Text / 3.7) - (4.52 / re_poz40.Text) * Math.Log10(7 / re_poz40.Text + (chrop_poz40.Text / 7))))) ^ 2), 5)
     End Sub
 
-    Private Sub re_poz45_TextChanged(sender As Object, e As EventArgs)
+    Private Sub re_poz45_TextChanged(sender As Object, e As EventArgs) Handles re_poz45.TextChanged
         l_poz45.Text = Math.Round(1 / ((2 * (Math.Log10((chrop_poz45.Text / 3.7) - (4.52 / re_poz45.Text) * Math.Log10(7 / re_poz45.Text + (chrop_poz45.Text / 7))))) ^ 2), 5)
     End Sub
 
@@ -226,7 +226,7 @@ Partial Public Class IxtaLin
         l_poz50.Text = Math.Round(1 / ((2 * (Math.Log10((chrop_poz50.Text / 3.7) - (4.52 / re_poz50.Text) * Math.Log10(7 / re_poz50.Text + (chrop_poz50.Text / 7))))) ^ 2), 5)
     End Sub
 
-    Private Sub l_poz25_TextChanged(sender As Object, e As EventArgs)
+    Private Sub l_poz25_TextChanged(sender As Object, e As EventArgs) Handles l_poz25.TextChanged
         Dim liczba5 As Double
         ' Darcy-Weisbach loss per metre, λ·opory_glikol_gsr·v²/(2d), rounded to one decimal.
         ' Example: 0.0444 × 1050 × 0.53² / (2 × 0.0262) ≈ 249.9.
@@ -246,7 +246,7 @@ Partial Public Class IxtaLin
         opor_poz40.Text = liczba5
     End Sub
 
-    Private Sub l_poz45_TextChanged(sender As Object, e As EventArgs)
+    Private Sub l_poz45_TextChanged(sender As Object, e As EventArgs) Handles l_poz45.TextChanged
         Dim liczba5 As Double
         liczba5 = Math.Round((l_poz45.Text * Val(opory_glikol_gsr.Text) * przepl_poz45.Text ^ 2) / (2 * sr_wew_poz45.Text), 1)
         opor_poz45.Text = liczba5

@@ -55,7 +55,7 @@ Partial Public Class IxtaLin
         End If
     End Sub
 
-    Private Sub RadioButton12_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RadioButton12_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton12.CheckedChanged
         sr_rury_rozejsc.Text = sr_rury45.Text & "x" & gr_rury45.Text
         opor_jedn_rury.Text = opor45_rury.Text
         If ComboBox1.SelectedIndex = 1 And Val(dl_rur_rozejsc.Text) > 0 Then
@@ -93,7 +93,7 @@ Partial Public Class IxtaLin
         opor_jedn_rury.Text = opor40_rury.Text
     End Sub
 
-    Private Sub opor45_rury_Click(sender As Object, e As EventArgs)
+    Private Sub opor45_rury_Click(sender As Object, e As EventArgs) Handles opor45_rury.TextChanged
         opor_jedn_rury.Text = opor45_rury.Text
     End Sub
 
@@ -113,7 +113,7 @@ Partial Public Class IxtaLin
         End If
     End Sub
 
-    Private Sub gr_rury45_Click(sender As Object, e As EventArgs)
+    Private Sub gr_rury45_Click(sender As Object, e As EventArgs) Handles gr_rury45.TextChanged
         If RadioButton12.Checked = True Then
             sr_rury_rozejsc.Text = sr_rury45.Text & "x" & gr_rury45.Text
             opor_jedn_rury.Text = opor45_rury.Text
@@ -211,7 +211,7 @@ Partial Public Class IxtaLin
     End Sub
 
 
-    Private Sub glikol_poj_TextChanged(sender As Object, e As EventArgs)
+    Private Sub glikol_poj_TextChanged(sender As Object, e As EventArgs) Handles glikol_poj.TextChanged
         If ComboBox1.SelectedIndex = 0 Then
             glikol_pion.Text = "0"
             poj_glikolu_rury.Text = "0"

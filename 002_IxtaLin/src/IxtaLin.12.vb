@@ -50,7 +50,7 @@ Partial Public Class IxtaLin
 
     End Sub
 
-    Private Sub tab_main_wydruk_Click(sender As Object, e As EventArgs)
+    Private Sub tab_main_wydruk_Click(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
 
         If TabControl1.SelectedTab Is tab_main_wydruk Then
 
@@ -66,7 +66,7 @@ Partial Public Class IxtaLin
 
     End Sub
 
-    Private Sub opor_podl_mh20_Click(sender As Object, e As EventArgs)
+    Private Sub opor_podl_mh20_Click(sender As Object, e As EventArgs) Handles opor_podl_mh20.TextChanged
 
         Dim rm As New System.Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         Dim rs = rm.GetResourceSet(My.Application.UICulture, True, True)

@@ -18,7 +18,7 @@ Partial Public Class IxtaLin
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
 
         Dim rm As New System.Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
         Dim rss As ResourceSet = rm.GetResourceSet(My.Application.UICulture, True, True)
@@ -390,7 +390,7 @@ Partial Public Class IxtaLin
     ''' <summary>
     ''' The pump's cooling power is mirrored into the pressure-loss and printout fields.
     ''' </summary>
-    Private Sub moc_chl_pompy_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub moc_chl_pompy_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles moc_chl_pompy.TextChanged
         opory_moc_chl.Text = moc_chl_pompy.Text
         wydruk_moc_chl.Text = moc_chl_pompy.Text
     End Sub

@@ -323,7 +323,7 @@ Partial Public Class IxtaLin
 #End Region
 
 #Region "Usuwanie il osob i cwu"
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         il_osob.Text = ""
         il_cwu.Text = ""
 

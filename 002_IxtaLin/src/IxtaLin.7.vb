@@ -16,7 +16,7 @@ Partial Public Class IxtaLin
     ''' Recomputes every flow-derived figure when the mass flow in kg/s changes. CDbl throws on
     ''' empty or non-numeric text, so this runs only while the field holds a number.
     ''' </summary>
-    Private Sub przeplyw_kgs_TextChanged(sender As Object, e As EventArgs)
+    Private Sub przeplyw_kgs_TextChanged(sender As Object, e As EventArgs) Handles przeplyw_kgs.TextChanged
         ' Converts kg/s to kg/h, rounded to 1 decimal: 0.5 kg/s gives 1800. Writing this field
         ' raises przeplyw_kg_TextChanged, which updates the volume flow.
         przeplyw_kg_ok.Text = CStr(Math.Round(CDbl(przeplyw_kgs.Text) * 3600, 1))
@@ -97,7 +97,7 @@ Partial Public Class IxtaLin
         wydruk_przeplyw_m3.Text = przeplyw_m3.Text
     End Sub
 
-    Private Sub przeplyw_m3_TextChanged(sender As Object, e As EventArgs)
+    Private Sub przeplyw_m3_TextChanged(sender As Object, e As EventArgs) Handles przeplyw_m3.TextChanged
         ' Converts m3/h to l/s by multiplying by 1000 and dividing by 3600: 1.714 gives 0.476.
         przeplyw_l.Text = CStr(Math.Round(CDbl(przeplyw_m3.Text) * 1000 / 3600, 3))
     End Sub
@@ -107,7 +107,7 @@ Partial Public Class IxtaLin
     ''' CheckedChanged also fires when the button is cleared, and this handler does not test
     ''' Checked.
     ''' </summary>
-    Private Sub wybor_sr25_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub wybor_sr25_CheckedChanged(sender As Object, e As EventArgs) Handles wybor_sr25.CheckedChanged
         wybrana_sr_rur.Text = sr25.Text & "x" & gr1_25.Text
         opor_jedn.Text = opor_25.Text
         ' The volume is recomputed only if the label contains the size digits. Otherwise the
@@ -124,7 +124,7 @@ Partial Public Class IxtaLin
         End If
     End Sub
 
-    Private Sub wybor_sr32_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub wybor_sr32_CheckedChanged(sender As Object, e As EventArgs) Handles wybor_sr32.CheckedChanged
         wybrana_sr_rur.Text = sr32.Text & "x" & gr1_32.Text
         opor_jedn.Text = opor_32.Text
         If InStr(wybrana_sr_rur.Text, "32") <> 0 Then
@@ -136,7 +136,7 @@ Partial Public Class IxtaLin
         End If
     End Sub
 
-    Private Sub wybor_sr40_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub wybor_sr40_CheckedChanged(sender As Object, e As EventArgs) Handles wybor_sr40.CheckedChanged
         wybrana_sr_rur.Text = sr40.Text & "x" & gr1_40.Text
         opor_jedn.Text = opor_40.Text
         If InStr(wybrana_sr_rur.Text, "40") <> 0 Then
@@ -160,7 +160,7 @@ Partial Public Class IxtaLin
         End If
     End Sub
 
-    Private Sub wybor_sr50_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub wybor_sr50_CheckedChanged(sender As Object, e As EventArgs) Handles wybor_sr50.CheckedChanged
         wybrana_sr_rur.Text = sr50.Text & "x" & gr1_50.Text
         opor_jedn.Text = opor_50.Text
 
@@ -173,7 +173,7 @@ Partial Public Class IxtaLin
         End If
     End Sub
 
-    Private Sub wybor_sr63_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub wybor_sr63_CheckedChanged(sender As Object, e As EventArgs) Handles wybor_sr63.CheckedChanged
         wybrana_sr_rur.Text = sr63.Text & "x" & gr1_63.Text
         opor_jedn.Text = opor_63.Text
         If InStr(wybrana_sr_rur.Text, "63") <> 0 Then
@@ -185,7 +185,7 @@ Partial Public Class IxtaLin
         End If
     End Sub
 
-    Private Sub wybor_sr75_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub wybor_sr75_CheckedChanged(sender As Object, e As EventArgs) Handles wybor_sr75.CheckedChanged
         wybrana_sr_rur.Text = sr75.Text & "x" & gr1_75.Text
         opor_jedn.Text = opor_75.Text
         If InStr(wybrana_sr_rur.Text, "75") <> 0 Then
@@ -285,7 +285,7 @@ Partial Public Class IxtaLin
     ''' <summary>
     ''' Keeps the printout diameter in step with the selected size.
     ''' </summary>
-    Private Sub wybrana_sr_rur_TextChanged(sender As Object, e As EventArgs)
+    Private Sub wybrana_sr_rur_TextChanged(sender As Object, e As EventArgs) Handles wybrana_sr_rur.TextChanged
         wydruk_srednica_rury.Text = wybrana_sr_rur.Text
     End Sub
 

@@ -10,7 +10,7 @@ Partial Public Class IxtaLin
     ''' floating-point division, so a zero in sr_wew45 gives Infinity rather than an exception. If
     ''' the numerator is also zero, the result is NaN.
     ''' </summary>
-    Private Sub l45_TextChanged(sender As Object, e As EventArgs)
+    Private Sub l45_TextChanged(sender As Object, e As EventArgs) Handles l45.TextChanged
         ' Only opory_glikol_gsr goes through Val. Val always reads a period as the decimal point,
         ' stops at the first character it cannot read, and returns 0 for empty text. The length,
         ' velocity and diameter fields are converted implicitly with the current culture. They
@@ -21,43 +21,43 @@ Partial Public Class IxtaLin
     ''' <summary>
     ''' Same formula and conversion rules as l45_TextChanged, using the 50 fields.
     ''' </summary>
-    Private Sub l50_TextChanged(sender As Object, e As EventArgs)
+    Private Sub l50_TextChanged(sender As Object, e As EventArgs) Handles l50.TextChanged
         opor_50.Text = Math.Round((l50.Text * Val(opory_glikol_gsr.Text) * (pr_przepl50.Text ^ 2)) / (2 * sr_wew50.Text), 1)
     End Sub
-    Private Sub l63_TextChanged(sender As Object, e As EventArgs)
+    Private Sub l63_TextChanged(sender As Object, e As EventArgs) Handles l63.TextChanged
         opor_63.Text = Math.Round((l63.Text * Val(opory_glikol_gsr.Text) * (pr_przepl63.Text ^ 2)) / (2 * sr_wew63.Text), 1)
     End Sub
 
-    Private Sub l75_TextChanged(sender As Object, e As EventArgs)
+    Private Sub l75_TextChanged(sender As Object, e As EventArgs) Handles l75.TextChanged
         opor_75.Text = Math.Round((l75.Text * Val(opory_glikol_gsr.Text) * (pr_przepl75.Text ^ 2)) / (2 * sr_wew75.Text), 1)
     End Sub
 
-    Private Sub l90_TextChanged(sender As Object, e As EventArgs)
+    Private Sub l90_TextChanged(sender As Object, e As EventArgs) Handles l90.TextChanged
         opor_90.Text = Math.Round((l90.Text * Val(opory_glikol_gsr.Text) * (pr_przepl90.Text ^ 2)) / (2 * sr_wew90.Text), 1)
     End Sub
 
-    Private Sub l110_TextChanged(sender As Object, e As EventArgs)
+    Private Sub l110_TextChanged(sender As Object, e As EventArgs) Handles l110.TextChanged
         opor_110.Text = Math.Round((l110.Text * Val(opory_glikol_gsr.Text) * (pr_przepl110.Text ^ 2)) / (2 * sr_wew110.Text), 1)
     End Sub
 
-    Private Sub l125_TextChanged(sender As Object, e As EventArgs)
+    Private Sub l125_TextChanged(sender As Object, e As EventArgs) Handles l125.TextChanged
         opor_125.Text = Math.Round((l125.Text * Val(opory_glikol_gsr.Text) * (pr_przepl125.Text ^ 2)) / (2 * sr_wew125.Text), 1)
     End Sub
 
-    Private Sub l140_TextChanged(sender As Object, e As EventArgs)
+    Private Sub l140_TextChanged(sender As Object, e As EventArgs) Handles l140.TextChanged
         opor_140.Text = Math.Round((l140.Text * Val(opory_glikol_gsr.Text) * (pr_przepl140.Text ^ 2)) / (2 * sr_wew140.Text), 1)
     End Sub
 
-    Private Sub l160_TextChanged(sender As Object, e As EventArgs)
+    Private Sub l160_TextChanged(sender As Object, e As EventArgs) Handles l160.TextChanged
         opor_160.Text = Math.Round((l160.Text * Val(opory_glikol_gsr.Text) * (pr_przepl160.Text ^ 2)) / (2 * sr_wew160.Text), 1)
     End Sub
 
 
-    Private Sub l180_TextChanged(sender As Object, e As EventArgs)
+    Private Sub l180_TextChanged(sender As Object, e As EventArgs) Handles l180.TextChanged
         opor_180.Text = Math.Round((l180.Text * Val(opory_glikol_gsr.Text) * (pr_przepl180.Text ^ 2)) / (2 * sr_wew180.Text), 1)
     End Sub
 
-    Private Sub l200_TextChanged(sender As Object, e As EventArgs)
+    Private Sub l200_TextChanged(sender As Object, e As EventArgs) Handles l200.TextChanged
         opor_200.Text = Math.Round((l200.Text * Val(opory_glikol_gsr.Text) * (pr_przepl200.Text ^ 2)) / (2 * sr_wew200.Text), 1)
     End Sub
 
@@ -292,6 +292,82 @@ Partial Public Class IxtaLin
         ElseIf pr_przepl125.Text > 0.9 Then
             sprawdz_sr125.BackColor = Color.Red
             sprawdz_sr125.Text = mngr.GetString("SrednicaNieZalecana", System.Globalization.CultureInfo.CurrentUICulture)
+
+        End If
+    End Sub
+    Private Sub pr_przepl140_Click(sender As Object, e As EventArgs) Handles pr_przepl140.TextChanged
+        Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
+        Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
+        re140.Text = Math.Round((sr_wew140.Text * pr_przepl140.Text) / Val(opory_glikol_lep.Text), 0)
+        If pr_przepl140.Text <= 0.65 And pr_przepl140.Text >= 0.3 Then
+            sprawdz_sr140.BackColor = Color.Green
+            sprawdz_sr140.Text = mngr.GetString("SrednicaZalecana", System.Globalization.CultureInfo.CurrentUICulture)
+        ElseIf pr_przepl140.Text > 0.65 And pr_przepl140.Text <= 0.9 Then
+            sprawdz_sr140.BackColor = Color.Orange
+            sprawdz_sr140.Text = mngr.GetString("SrednicaDopuszczalna", System.Globalization.CultureInfo.CurrentUICulture)
+        ElseIf pr_przepl140.Text < 0.3 Then
+            sprawdz_sr140.BackColor = Color.Red
+            sprawdz_sr140.Text = mngr.GetString("SrednicaZaDuza", System.Globalization.CultureInfo.CurrentUICulture)
+        ElseIf pr_przepl140.Text > 0.9 Then
+            sprawdz_sr140.BackColor = Color.Red
+            sprawdz_sr140.Text = mngr.GetString("SrednicaNieZalecana", System.Globalization.CultureInfo.CurrentUICulture)
+
+        End If
+    End Sub
+    Private Sub pr_przepl160_Click(sender As Object, e As EventArgs) Handles pr_przepl160.TextChanged
+        Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
+        Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
+        re160.Text = Math.Round((sr_wew160.Text * pr_przepl160.Text) / Val(opory_glikol_lep.Text), 0)
+        If pr_przepl160.Text <= 0.65 And pr_przepl160.Text >= 0.3 Then
+            sprawdz_sr160.BackColor = Color.Green
+            sprawdz_sr160.Text = mngr.GetString("SrednicaZalecana", System.Globalization.CultureInfo.CurrentUICulture)
+        ElseIf pr_przepl160.Text > 0.65 And pr_przepl160.Text <= 0.9 Then
+            sprawdz_sr160.BackColor = Color.Orange
+            sprawdz_sr160.Text = mngr.GetString("SrednicaDopuszczalna", System.Globalization.CultureInfo.CurrentUICulture)
+        ElseIf pr_przepl160.Text < 0.3 Then
+            sprawdz_sr160.BackColor = Color.Red
+            sprawdz_sr160.Text = mngr.GetString("SrednicaZaDuza", System.Globalization.CultureInfo.CurrentUICulture)
+        ElseIf pr_przepl160.Text > 0.9 Then
+            sprawdz_sr160.BackColor = Color.Red
+            sprawdz_sr160.Text = mngr.GetString("SrednicaNieZalecana", System.Globalization.CultureInfo.CurrentUICulture)
+
+        End If
+    End Sub
+    Private Sub pr_przepl180_Click(sender As Object, e As EventArgs) Handles pr_przepl180.TextChanged
+        Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
+        Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
+        re180.Text = Math.Round((sr_wew180.Text * pr_przepl180.Text) / Val(opory_glikol_lep.Text), 0)
+        If pr_przepl180.Text <= 0.65 And pr_przepl180.Text >= 0.3 Then
+            sprawdz_sr180.BackColor = Color.Green
+            sprawdz_sr180.Text = mngr.GetString("SrednicaZalecana", System.Globalization.CultureInfo.CurrentUICulture)
+        ElseIf pr_przepl180.Text > 0.65 And pr_przepl180.Text <= 0.9 Then
+            sprawdz_sr180.BackColor = Color.Orange
+            sprawdz_sr180.Text = mngr.GetString("SrednicaDopuszczalna", System.Globalization.CultureInfo.CurrentUICulture)
+        ElseIf pr_przepl180.Text < 0.3 Then
+            sprawdz_sr180.BackColor = Color.Red
+            sprawdz_sr180.Text = mngr.GetString("SrednicaZaDuza", System.Globalization.CultureInfo.CurrentUICulture)
+        ElseIf pr_przepl180.Text > 0.9 Then
+            sprawdz_sr180.BackColor = Color.Red
+            sprawdz_sr180.Text = mngr.GetString("SrednicaNieZalecana", System.Globalization.CultureInfo.CurrentUICulture)
+
+        End If
+    End Sub
+    Private Sub pr_przepl200_Click(sender As Object, e As EventArgs) Handles pr_przepl200.TextChanged
+        Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
+        Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
+        re200.Text = Math.Round((sr_wew200.Text * pr_przepl200.Text) / Val(opory_glikol_lep.Text), 0)
+        If pr_przepl200.Text <= 0.65 And pr_przepl200.Text >= 0.3 Then
+            sprawdz_sr200.BackColor = Color.Green
+            sprawdz_sr200.Text = mngr.GetString("SrednicaZalecana", System.Globalization.CultureInfo.CurrentUICulture)
+        ElseIf pr_przepl200.Text > 0.65 And pr_przepl200.Text <= 0.9 Then
+            sprawdz_sr200.BackColor = Color.Orange
+            sprawdz_sr200.Text = mngr.GetString("SrednicaDopuszczalna", System.Globalization.CultureInfo.CurrentUICulture)
+        ElseIf pr_przepl200.Text < 0.3 Then
+            sprawdz_sr200.BackColor = Color.Red
+            sprawdz_sr200.Text = mngr.GetString("SrednicaZaDuza", System.Globalization.CultureInfo.CurrentUICulture)
+        ElseIf pr_przepl200.Text > 0.9 Then
+            sprawdz_sr200.BackColor = Color.Red
+            sprawdz_sr200.Text = mngr.GetString("SrednicaNieZalecana", System.Globalization.CultureInfo.CurrentUICulture)
 
         End If
     End Sub
