@@ -1343,7 +1343,7 @@ Partial Class IxtaLin
         resources.ApplyResources(Me.TableLayoutPanel28, "TableLayoutPanel28")
         Me.TableLayoutPanel28.Controls.Add(Me.Label405, 3, 0)
         Me.TableLayoutPanel28.Controls.Add(Me.Label395, 0, 0)
-        Me.TableLayoutPanel28.Controls.Add(Me.wydruk_pa_inne, 1, 2)
+        Me.TableLayoutPanel28.Controls.Add(Me.wydruk_pa_inne, 2, 2)
         Me.TableLayoutPanel28.Controls.Add(Me.wydruk_mh2o, 1, 1)
         Me.TableLayoutPanel28.Controls.Add(Me.Label400, 2, 0)
         Me.TableLayoutPanel28.Controls.Add(Me.wydruk_pa, 2, 1)

@@ -32,14 +32,14 @@ Partial Public Class IxtaLin
         ' Only the exact culture names "pl", "en" and "de" match. A specific culture such as
         ' "pl-PL" leaves the image unchanged.
         If (System.Globalization.CultureInfo.CurrentUICulture.Name = "pl") Then
-            wybrany_kolektor_image.Image = Image.FromFile(Application.StartupPath + "\data\horizontal.png")
-            PictureBox4.Image = Image.FromFile(Application.StartupPath + "\data\horizontal.png")
+            wybrany_kolektor_image.Image = Image.FromFile(Application.StartupPath + "/data/horizontal.png")
+            PictureBox4.Image = Image.FromFile(Application.StartupPath + "/data/horizontal.png")
         ElseIf (System.Globalization.CultureInfo.CurrentUICulture.Name = "en") Then
-            wybrany_kolektor_image.Image = Image.FromFile(Application.StartupPath + "\data\horizontal_EN.png")
-            PictureBox4.Image = Image.FromFile(Application.StartupPath + "\data\horizontal_EN.png")
+            wybrany_kolektor_image.Image = Image.FromFile(Application.StartupPath + "/data/horizontal_EN.png")
+            PictureBox4.Image = Image.FromFile(Application.StartupPath + "/data/horizontal_EN.png")
         ElseIf (System.Globalization.CultureInfo.CurrentUICulture.Name = "de") Then
-            wybrany_kolektor_image.Image = Image.FromFile(Application.StartupPath + "\data\horizontal_DE.png")
-            PictureBox4.Image = Image.FromFile(Application.StartupPath + "\data\horizontal_DE.png")
+            wybrany_kolektor_image.Image = Image.FromFile(Application.StartupPath + "/data/horizontal_DE.png")
+            PictureBox4.Image = Image.FromFile(Application.StartupPath + "/data/horizontal_DE.png")
         End If
 
         ' The string cases are converted to numbers and compared with the integer index. -1 (no
@@ -56,11 +56,11 @@ Partial Public Class IxtaLin
                 opory_kolektor_temp.Text = rm.GetString("WyborKolektorInfoPoziomy", System.Globalization.CultureInfo.CurrentUICulture)
 
                 If (System.Globalization.CultureInfo.CurrentUICulture.Name = "pl") Then
-                    wybrany_kolektor_image.Image = Image.FromFile(Application.StartupPath + "\data\horizontal.png")
+                    wybrany_kolektor_image.Image = Image.FromFile(Application.StartupPath + "/data/horizontal.png")
                 ElseIf (System.Globalization.CultureInfo.CurrentUICulture.Name = "en") Then
-                    wybrany_kolektor_image.Image = Image.FromFile(Application.StartupPath + "\data\horizontal_EN.png")
+                    wybrany_kolektor_image.Image = Image.FromFile(Application.StartupPath + "/data/horizontal_EN.png")
                 ElseIf (System.Globalization.CultureInfo.CurrentUICulture.Name = "de") Then
-                    wybrany_kolektor_image.Image = Image.FromFile(Application.StartupPath + "\data\horizontal_DE.png")
+                    wybrany_kolektor_image.Image = Image.FromFile(Application.StartupPath + "/data/horizontal_DE.png")
                 End If
 
                 TabControl1.TabPages.Remove(tab_main_pionowy)

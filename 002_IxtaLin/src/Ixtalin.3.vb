@@ -61,7 +61,7 @@ Partial Public Class IxtaLin
         SendMessage(Panel1.Handle, &H317, dc1, 54)
         gr_dest.ReleaseHdc(dc1)
 
-        Dim scr_path As String = Application.StartupPath + "\data\"
+        Dim scr_path As String = Application.StartupPath + "/data/"
 
         ' Print and PDF export both read the capture back from this fixed file, which each capture
         ' overwrites. Save throws if the data folder is missing or not writable.
@@ -76,7 +76,7 @@ Partial Public Class IxtaLin
         CaptureScreen()
         ' FromFile keeps the bitmap file locked until the image is disposed, so the Dispose below
         ' must run before the next capture overwrites the file.
-        Dim Img As Image = Image.FromFile(Application.StartupPath + "\data\" & "IxtaLin_wydruk.bmp")
+        Dim Img As Image = Image.FromFile(Application.StartupPath + "/data/" & "IxtaLin_wydruk.bmp")
         ' Printer units are hundredths of an inch, so the page image is stretched to 7.5 × 11.1
         ' inches whatever the panel's own aspect ratio.
         e.Graphics.DrawImage(Img, 70, 30, 750, 1110)
@@ -154,7 +154,7 @@ Partial Public Class IxtaLin
         Info.Refresh()
 
         Dim pdf As PdfDocument = New PdfDocument()
-        Dim scr_path As String = Application.StartupPath + "\data\"
+        Dim scr_path As String = Application.StartupPath + "/data/"
 
         pdf.Pages.Add(New PdfPage())
         Dim xgr As XGraphics = XGraphics.FromPdfPage(pdf.Pages(0))
