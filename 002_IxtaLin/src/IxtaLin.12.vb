@@ -349,4 +349,11 @@ Partial Public Class IxtaLin
         wydruk_typ_rury_rozejsc.Text = rm.GetString("TypRuryNie", System.Globalization.CultureInfo.CurrentUICulture)
 
     End Sub
+    ' The tab controls and ComboBox1 are owner-drawn (DrawMode in the designer): each tab or item shows its text.
+    Private Sub OwnerDraw_DrawItem(sender As Object, e As DrawItemEventArgs) Handles TabControl1.DrawItem, TabControl2.DrawItem, ComboBox1.DrawItem
+        If e.Index < 0 Then Exit Sub
+        e.DrawBackground()
+        Dim text As String = If(TypeOf sender Is TabControl, CType(sender, TabControl).TabPages(e.Index).Text, CType(sender, ComboBox).Items(e.Index).ToString())
+        TextRenderer.DrawText(e.Graphics, text, e.Font, e.Bounds, e.ForeColor, TextFormatFlags.VerticalCenter)
+    End Sub
 End Class
