@@ -529,7 +529,7 @@ Partial Public Class IxtaLin
     ''' is.
     ''' </summary>
     Private hdc As IntPtr
-    Private updaterModulePath As String
+    Private updaterModulePath As String = System.IO.Path.Combine(Application.StartupPath, "updater.exe")
     Private _formatNumber As String
     ''' <summary>
     ''' Three Decimal fields, named in parallel with the combo boxes wybor_rozstaw_poz32,
