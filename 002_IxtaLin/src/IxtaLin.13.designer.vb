@@ -40,6 +40,7 @@ Partial Class IxtaLin
     Friend WithEvents MenuItem3 As MenuItem
     Friend WithEvents UpdaterOptionsMenuItem As MenuItem
     Friend WithEvents MenuItem_about As MenuItem
+    Friend WithEvents MenuItem_konto As MenuItem
     Friend WithEvents gr1_200 As System.Windows.Forms.Label
     Friend WithEvents sr200 As System.Windows.Forms.Label
     Friend WithEvents Label213 As System.Windows.Forms.Label

@@ -898,7 +898,7 @@ Partial Class IxtaLin
         '
         'MainMenu1
         '
-        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.CheckForUpdatesMenuItem, Me.UpdaterOptionsMenuItem, Me.MenuItem_about})
+        Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.CheckForUpdatesMenuItem, Me.UpdaterOptionsMenuItem, Me.MenuItem_about, Me.MenuItem_konto})
         resources.ApplyResources(Me.MainMenu1, "MainMenu1")
         '
         'CheckForUpdatesMenuItem
@@ -915,6 +915,11 @@ Partial Class IxtaLin
         '
         Me.MenuItem_about.Index = 2
         resources.ApplyResources(Me.MenuItem_about, "MenuItem_about")
+        '
+        'MenuItem_konto
+        '
+        Me.MenuItem_konto.Index = 3
+        resources.ApplyResources(Me.MenuItem_konto, "MenuItem_konto")
         '
         'MainMenu2
         '

@@ -1103,6 +1103,7 @@ Partial Class IxtaLin
         Me.CheckForUpdatesMenuItem = New System.Windows.Forms.MenuItem()
         Me.UpdaterOptionsMenuItem = New System.Windows.Forms.MenuItem()
         Me.MenuItem_about = New System.Windows.Forms.MenuItem()
+        Me.MenuItem_konto = New System.Windows.Forms.MenuItem()
         Me.MainMenu2 = New System.Windows.Forms.MainMenu(Me.components)
         Me.MenuItem3 = New System.Windows.Forms.MenuItem()
         Me.TabControl1.SuspendLayout()

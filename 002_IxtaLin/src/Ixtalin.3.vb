@@ -208,6 +208,10 @@ Partial Public Class IxtaLin
         about.Show()
     End Sub
 
+    Private Sub MenuItem_konto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem_konto.Click
+        login.Show()
+    End Sub
+
 
 #End Region
 

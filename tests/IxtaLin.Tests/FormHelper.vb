@@ -9,4 +9,16 @@ Module FormHelper
     Sub Click(ByVal button As Button)
         GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
     End Sub
+
+    ' Closes each message box as it opens, as a user pressing OK does.
+    Function CloseMessageBoxes() As Timer
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    For Each box In Application.OpenForms.Cast(Of Form).Where(Function(w) w.GetType().Name = "MessageBoxForm").ToList()
+                                        box.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        Return closer
+    End Function
 End Module
