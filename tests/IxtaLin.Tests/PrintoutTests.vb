@@ -1,5 +1,16 @@
 Public Class PrintoutTests
 
+    <Fact>
+    Public Sub OpeningThePrintoutPageRefreshesIt()
+        Using f = OpenMainWindow()
+            f.ComboBox1.SelectedIndex = 0
+            f.combo_glikol.SelectedIndex = 4
+            f.TabControl1.SelectedTab = f.tab_main_wydruk
+            Assert.Equal("Glikol propylenowy 30%", f.wydruk_rodzaj_glikolu.Text)
+            Assert.Equal(CStr(Date.Today), f.data_wydruku.Text)
+        End Using
+    End Sub
+
     ' The save dialog is answered by entering the file name and pressing Save, as a user does.
     <Fact>
     Public Sub PdfExportWritesOnePageWithTheImage()
