@@ -15,8 +15,8 @@ Partial Public Class IxtaLin
         ' the density, gives the velocity in m/s. Example: 1.2 kg/s, d = 0.0514 m and 1050 give
         ' 1.2 / (0.002075 * 1050), about 0.55. This reads sr_wew63.Text, so it must stay after the
         ' line above. Val turns empty density text into 0, which makes the result infinite instead
-        ' of throwing. przeplyw_kgs.Text is not passed through Val, so text that is not a number
-        ' throws.
+        ' of throwing. przeplyw_kgs.Text goes through Val too: the designer sets the wall thickness
+        ' before the flow has a value.
         pr_przepl63.Text = Math.Round(Val(przeplyw_kgs.Text) / ((3.14159 * ((sr_wew63.Text * sr_wew63.Text) / 4) * Val(opory_glikol_gsr.Text))), 2)
 
     End Sub
