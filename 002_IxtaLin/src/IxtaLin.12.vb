@@ -61,6 +61,20 @@ Partial Public Class IxtaLin
             ' A Date with no time part converts to a date-only string in the current culture.
             data_wydruku.Text = Date.Today
             wydruk_rodzaj_glikolu.Text = combo_glikol.Text
+            wydruk_obiekt.Text = obiekt_klient.Text
+            wydruk_opracowal.Text = opracowal.Text
+            wydruk_zapotrz_moc_grz.Text = zapotrzebowanie.Text
+            wydruk_zapotrz_en_rok.Text = zapotrz_rok.Text
+            wydruk_zapotrz_en_cwu.Text = zapotrz_en_rok.Text
+            wydruk_zapotrz_rok_razem.Text = zapotrz_razem.Text
+            wydruk_il_osob.Text = il_osob.Text
+            wydruk_il_cwu.Text = il_cwu.Text
+            wydruk_temp_cwu.Text = temp_cwu.Text
+            wydruk_temp_zw.Text = temp_zw.Text
+            wydruk_moc_grz.Text = moc_pompy.Text
+            wydruk_cop.Text = cop_podst.Text
+            wydruk_pobor_en.Text = pobor_en.Text
+            wydruk_czas_pracy_pompy.Text = czas_pracy_pompy.Text
 
         End If
 

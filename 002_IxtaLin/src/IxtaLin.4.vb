@@ -395,7 +395,7 @@ Partial Public Class IxtaLin
         wydruk_moc_chl.Text = moc_chl_pompy.Text
     End Sub
 
-    Private Sub ilosc_cwu_label_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ilosc_cwu_label.TextChanged
+    Private Sub ilosc_cwu_label_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ilosc_cwu_label.TextChanged, liczba_os_cwu.TextChanged
 
         Try
             ' The extra hot-water power is persons × amount × 0.5 / 80, rounded to one decimal.
@@ -413,7 +413,7 @@ Partial Public Class IxtaLin
         End Try
     End Sub
 
-    Private Sub zwieksz_moc_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zwieksz_moc.TextChanged
+    Private Sub zwieksz_moc_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zwieksz_moc.TextChanged, norm_obc.TextChanged, zwieksz_moc_wod.TextChanged
 
         ' Val reads only leading digits with "." as the decimal point, so it decides here whether
         ' the extra power is added at all.
@@ -422,7 +422,7 @@ Partial Public Class IxtaLin
             Try
                 ' Total heating power = normative load + extra power + hot-water power, rounded to
                 ' 0.1, e.g. 8.4 + 1.0 + 1.2 = 10.6. Convert.ToDecimal uses the current culture.
-                Dim wynik As Decimal = Math.Round(Convert.ToDecimal(norm_obc.Text) + Convert.ToDecimal(zwieksz_moc.Text) + Convert.ToDecimal(zwieksz_moc_wod.Text), 1)
+                Dim wynik As Decimal = Math.Round(Convert.ToDecimal(norm_obc.Text) + Convert.ToDecimal(zwieksz_moc.Text) + Val(zwieksz_moc_wod.Text), 1)
 
                 calk_moc_grz.Text = Format(wynik, "# ##0.0")
             Catch ex As Exception
@@ -430,7 +430,7 @@ Partial Public Class IxtaLin
             End Try
         Else
             Try
-                Dim wynik As Decimal = Math.Round(Convert.ToDecimal(norm_obc.Text) + Convert.ToDecimal(zwieksz_moc_wod.Text), 1)
+                Dim wynik As Decimal = Math.Round(Convert.ToDecimal(norm_obc.Text) + Val(zwieksz_moc_wod.Text), 1)
 
                 calk_moc_grz.Text = Format(wynik, "# ##0.0")
             Catch ex As Exception

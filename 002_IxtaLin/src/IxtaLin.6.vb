@@ -312,7 +312,7 @@ Partial Public Class IxtaLin
 
         ' Triggered by cop_pion but reads cop_podst, with the same formula as the heating-power
         ' handler.
-        If (IsNumeric(cop_podst.Text)) And (Val(cop_podst.Text) > 0) Then
+        If (IsNumeric(cop_podst.Text)) And (Val(cop_podst.Text) > 0) And IsNumeric(calk_moc_grz.Text) Then
 
             calk_moc_chl.Text = Math.Round((Convert.ToDouble(Decimal.Parse(calk_moc_grz.Text)) * CStr(Decimal.One - Decimal.Parse(CStr(Decimal.One / Decimal.Parse(cop_podst.Text))))), 2)
 
@@ -320,6 +320,51 @@ Partial Public Class IxtaLin
         calk_moc_chl_poz.Text = calk_moc_chl.Text
     End Sub
 
+    ' COP i moc dodatkowa z innych zakładek
+    Private Sub cop_podst_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cop_podst.TextChanged
+        If IsNumeric(cop_podst.Text) Then
+            cop_pion.Text = cop_podst.Text
+            cop_poz.Text = cop_podst.Text
+        End If
+    End Sub
+
+    Private Sub zwieksz_moc_poz_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zwieksz_moc_poz.TextChanged
+        zwieksz_moc.Text = zwieksz_moc_poz.Text
+    End Sub
+
+    ' Moc chłodnicza [kW] = moc grzewcza × (1 − 1/COP), pobór mocy = moc / COP, czas pracy [h/rok] = zapotrzebowanie roczne / moc
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If IsNumeric(moc_pompy.Text) And IsNumeric(cop_podst.Text) And (Val(cop_podst.Text) > 0) Then
+            moc_chl_pompy.Text = Math.Round(Val(moc_pompy.Text) * (1 - 1 / Val(cop_podst.Text)), 2)
+            pobor_en.Text = Math.Round(Val(moc_pompy.Text) / Val(cop_podst.Text), 2)
+            If (Val(zapotrz_razem.Text) > 0) And (Val(moc_pompy.Text) > 0) Then
+                czas_pracy_pompy.Text = Math.Round(Val(zapotrz_razem.Text) / Val(moc_pompy.Text), 0)
+                czas_pracy.Text = czas_pracy_pompy.Text
+                czas_pracy_poz.Text = czas_pracy_pompy.Text
+            End If
+        End If
+    End Sub
+
+#End Region
+
+#Region "Budynek - zapotrzebowanie na moc i energię"
+    ' Zapotrzebowanie [kW] = powierzchnia × wskaźnik [W/m²] / 1000, energia [kWh/rok] = powierzchnia × wskaźnik [kWh/(m²·rok)]
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If IsNumeric(pow_budynku.Text) And IsNumeric(wskaz_na_moc.Text) Then
+            zapotrzebowanie.Text = Math.Round(Val(pow_budynku.Text) * Val(wskaz_na_moc.Text) / 1000, 1)
+            norm_obc.Text = zapotrzebowanie.Text
+            norm_obc_poz.Text = zapotrzebowanie.Text
+        End If
+        If check_en1_war_wlas.Checked = True Then
+            If IsNumeric(zapotrz_rok_wlasna.Text) Then zapotrz_rok.Text = zapotrz_rok_wlasna.Text
+        ElseIf IsNumeric(pow_budynku.Text) And IsNumeric(wskaz_na_ener.Text) Then
+            zapotrz_rok.Text = Math.Round(Val(pow_budynku.Text) * Val(wskaz_na_ener.Text), 0)
+        End If
+    End Sub
+
+    Private Sub zapotrz_razem_Oblicz(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zapotrz_rok.TextChanged, zapotrz_en_rok.TextChanged
+        zapotrz_razem.Text = Val(zapotrz_rok.Text) + Val(zapotrz_en_rok.Text)
+    End Sub
 #End Region
 
 #Region "Usuwanie il osob i cwu"
@@ -329,6 +374,21 @@ Partial Public Class IxtaLin
 
         temp_cwu.Text = ""
         temp_zw.Text = ""
+    End Sub
+
+    ' Liczba osób i zużycie c.w.u. trafiają do zakładek kolektorów; energia na c.w.u. [kWh/rok] = osoby × l/d × 365 × 4.19 × Δt / 3600
+    Private Sub il_osob_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles il_osob.TextChanged, il_cwu.TextChanged, temp_cwu.TextChanged, temp_zw.TextChanged
+        If IsNumeric(il_osob.Text) Then
+            liczba_os_cwu.Text = il_osob.Text
+            liczba_os_cwu_poz.Text = il_osob.Text
+        End If
+        If IsNumeric(il_cwu.Text) Then
+            ilosc_cwu_label.Text = il_cwu.Text
+            ilosc_cwu_poz.Text = il_cwu.Text
+        End If
+        If IsNumeric(il_osob.Text) And IsNumeric(il_cwu.Text) And IsNumeric(temp_cwu.Text) And IsNumeric(temp_zw.Text) Then
+            zapotrz_en_rok.Text = Math.Round(Val(il_osob.Text) * Val(il_cwu.Text) * 365 * 4.19 * (Val(temp_cwu.Text) - Val(temp_zw.Text)) / 3600, 0)
+        End If
     End Sub
 #End Region
 

@@ -3,6 +3,8 @@ Public Class CalculationTests
     <Fact>
     Public Sub ExtraPowerAndCopGiveHeatingAndCoolingPower()
         Using f = OpenMainWindow()
+            f.pow_budynku.Text = "160" : f.wskaz_na_moc.Text = "50"
+            Click(f.Button1)
             f.cop_podst.Text = "4"
             f.zwieksz_moc.Text = "2"
             Assert.Equal(10D, CDec(f.calk_moc_grz.Text))
