@@ -296,11 +296,23 @@ Partial Public Class IxtaLin
         opor_poj_petli_poz.Text = Format(Math.Round(Val(dl_obiegu_poz.Text) * Val(opor_jedn_poz.Text), 0), "### ###")
     End Sub
 
+    Private Sub opor_poj_petli_poz_TextChanged(sender As Object, e As EventArgs) Handles opor_poj_petli_poz.TextChanged, opory_miejsc_poz.TextChanged
+        ' The circuit's loss plus the local resistances in percent, in Pa and then in m H2O.
+        opor_kolektora_pa_poz.Text = Format(Math.Round(Val(opor_poj_petli_poz.Text) * (1 + Val(opory_miejsc_poz.Text) / 100), 0), "### ###")
+        opor_kolektora_mh2_poz.Text = Val(opor_kolektora_pa_poz.Text) / 10000
+    End Sub
+
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         ' Val reads empty or non-numeric text as 0, so the first click on an empty box gives 1.
         opory_miejsc_poz.Text = Val(opory_miejsc_poz.Text) + 1
     End Sub
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
         opory_miejsc_poz.Text = Val(opory_miejsc_poz.Text) - 1
+    End Sub
+    Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
+        opor_miejsc.Text = Val(opor_miejsc.Text) - 1
+    End Sub
+    Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
+        opor_miejsc.Text = Val(opor_miejsc.Text) + 1
     End Sub
 End Class

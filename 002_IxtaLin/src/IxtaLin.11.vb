@@ -89,6 +89,33 @@ Partial Public Class IxtaLin
         wydruk_sr_rury_rozdz.Text = sr_rury_rozejsc.Text
     End Sub
 
+    ''' <summary>
+    ''' The riser rows from the flow per borehole: inner diameter, roughness, velocity, Reynolds
+    ''' number, friction factor and loss per metre, as the main table computes them.
+    ''' </summary>
+    Private Sub przeplyw_ururka_rury_TextChanged(sender As Object, e As EventArgs) Handles przeplyw_ururka_rury.TextChanged
+        If Val(przeplyw_ururka_rury.Text) > 0 And Val(opory_glikol_gsr.Text) > 0 Then
+            sr_wew40_rury.Text = (Val(sr_zew40_rury.Text) - 2 * Val(gr1_rury40.Text)) / 1000
+            chrop_rury40.Text = New Decimal(Math.Round((1 / 1000000) / sr_wew40_rury.Text, 5))
+            przepl40_rury.Text = Math.Round(przeplyw_ururka_rury.Text / ((3.14159 * ((sr_wew40_rury.Text * sr_wew40_rury.Text) / 4)) * Val(opory_glikol_gsr.Text)), 2)
+            re_rury40.Text = Math.Round((sr_wew40_rury.Text * przepl40_rury.Text) / Val(opory_glikol_lep.Text), 0)
+            l_rury40.Text = Math.Round(1 / ((2 * Math.Log10(chrop_rury40.Text / 3.7 - 4.52 / re_rury40.Text * Math.Log10(7 / re_rury40.Text + chrop_rury40.Text / 7))) ^ 2), 5)
+            opor40_rury.Text = Math.Round(((l_rury40.Text * Val(opory_glikol_gsr.Text) * przepl40_rury.Text ^ 2) / (2 * sr_wew40_rury.Text)), 1)
+            sr_wew45_rury.Text = (Val(sr_zew45_rury.Text) - 2 * Val(gr1_rury45.Text)) / 1000
+            chrop_rury45.Text = New Decimal(Math.Round((1 / 1000000) / sr_wew45_rury.Text, 5))
+            przepl45_rury.Text = Math.Round(przeplyw_ururka_rury.Text / ((3.14159 * ((sr_wew45_rury.Text * sr_wew45_rury.Text) / 4)) * Val(opory_glikol_gsr.Text)), 2)
+            re_rury45.Text = Math.Round((sr_wew45_rury.Text * przepl45_rury.Text) / Val(opory_glikol_lep.Text), 0)
+            l_rury45.Text = Math.Round(1 / ((2 * Math.Log10(chrop_rury45.Text / 3.7 - 4.52 / re_rury45.Text * Math.Log10(7 / re_rury45.Text + chrop_rury45.Text / 7))) ^ 2), 5)
+            opor45_rury.Text = Math.Round(((l_rury45.Text * Val(opory_glikol_gsr.Text) * przepl45_rury.Text ^ 2) / (2 * sr_wew45_rury.Text)), 1)
+            sr_wew50_rury.Text = (Val(sr_zew50_rury.Text) - 2 * Val(gr1_rury50.Text)) / 1000
+            chrop_rury50.Text = New Decimal(Math.Round((1 / 1000000) / sr_wew50_rury.Text, 5))
+            przepl50_rury.Text = Math.Round(przeplyw_ururka_rury.Text / ((3.14159 * ((sr_wew50_rury.Text * sr_wew50_rury.Text) / 4)) * Val(opory_glikol_gsr.Text)), 2)
+            re_rury50.Text = Math.Round((sr_wew50_rury.Text * przepl50_rury.Text) / Val(opory_glikol_lep.Text), 0)
+            l_rury50.Text = Math.Round(1 / ((2 * Math.Log10(chrop_rury50.Text / 3.7 - 4.52 / re_rury50.Text * Math.Log10(7 / re_rury50.Text + chrop_rury50.Text / 7))) ^ 2), 5)
+            opor50_rury.Text = Math.Round(((l_rury50.Text * Val(opory_glikol_gsr.Text) * przepl50_rury.Text ^ 2) / (2 * sr_wew50_rury.Text)), 1)
+        End If
+    End Sub
+
     Private Sub opor40_rury_Click(sender As Object, e As EventArgs) Handles opor40_rury.TextChanged
         opor_jedn_rury.Text = opor40_rury.Text
     End Sub
@@ -288,6 +315,11 @@ Partial Public Class IxtaLin
             glikol_razem.Text = Math.Round(Decimal.Parse(glikol_poj.Text) + Decimal.Parse(glikol_pion.Text) + Decimal.Parse(poj_glikolu_rury.Text), 0)
         End If
 
+    End Sub
+
+    Private Sub opor_ururka_pion_TextChanged(sender As Object, e As EventArgs) Handles opor_ururka_pion.TextChanged
+        ' A new loss per U-tube metre reaches the borehole loss and the totals, as above.
+        If Val(opor_ururka_pion.Text) > 0 Then poj_glikolu_rury_TextChanged(sender, e)
     End Sub
 
     Private Sub opory_inne_mh2o_TextChanged(sender As Object, e As KeyPressEventArgs) Handles opory_inne_mh2o.KeyPress

@@ -61,6 +61,8 @@ Partial Public Class IxtaLin
             ' A Date with no time part converts to a date-only string in the current culture.
             data_wydruku.Text = Date.Today
             wydruk_rodzaj_glikolu.Text = combo_glikol.Text
+            wydruk_dl_przew_dobieg.Text = dlugosc_przew.Text
+            wydruk_rodzaj_rury.Text = ComboBox2.Text
 
         End If
 

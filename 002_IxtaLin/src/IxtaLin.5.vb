@@ -239,6 +239,28 @@ Partial Public Class IxtaLin
 
     End Sub
 
+    ' The mixtures of combo_glikol in item order, at about 0 °C (the collector's temperature):
+    ' density [kg/m³], specific heat [kJ/(kg·K)], kinematic viscosity [m²/s].
+    Private ReadOnly glikol_dane(,) As Decimal = {{1040D, 3.74D, 0.0000032D}, {1048D, 3.65D, 0.0000036D}, {1056D, 3.56D, 0.0000042D},
+                                                 {1029D, 3.9D, 0.0000048D}, {1034D, 3.84D, 0.0000058D}, {1038D, 3.77D, 0.0000072D}}
+
+    ''' <summary>
+    ''' The chosen glycol gives density, specific heat and viscosity; a new glycol, source power,
+    ''' temperature difference or U-tube size runs the recompute path above once a power is shown.
+    ''' </summary>
+    Private Sub combo_glikol_SelectedIndexChanged(sender As Object, e As EventArgs) Handles combo_glikol.SelectedIndexChanged, opory_moc_chl.TextChanged, opory_roznica_temp.ValueChanged, wybor_sr_ururka_pion32.CheckedChanged, wybor_sr_ururka_pion40.CheckedChanged, wybor_sr_ururka_pion45.CheckedChanged
+        If combo_glikol.SelectedIndex = -1 Then Exit Sub
+        opory_glikol_gsr.Text = glikol_dane(combo_glikol.SelectedIndex, 0)
+        opory_glikol_ciep.Text = glikol_dane(combo_glikol.SelectedIndex, 1)
+        opory_glikol_lep.Text = glikol_dane(combo_glikol.SelectedIndex, 2)
+        If IsNumeric(opory_moc_chl.Text) Then check_podzial_instalacji_checked(sender, e)
+    End Sub
+
+    Private Sub opory_temp_zasil_ValueChanged(sender As Object, e As EventArgs) Handles opory_temp_zasil.ValueChanged, opory_roznica_temp.ValueChanged
+        opory_temp_powrot.Text = opory_temp_zasil.Value - opory_roznica_temp.Value
+        opory_temp_sr.Text = (opory_temp_zasil.Value + opory_temp_powrot.Text) / 2
+    End Sub
+
     Private Sub podzial_oblicz_dla_il_odwiertow_Keypressed(sender As Object, e As KeyPressEventArgs) Handles podzial_oblicz_dla_il_odwiertow.KeyPress
         Dim isCurrentDeciSeparator As Boolean = Char.IsDigit(e.KeyChar)
         ' 44 is the comma. isCurrentDeciSeparator holds the digit test, not the separator test.

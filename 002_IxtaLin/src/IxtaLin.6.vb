@@ -320,6 +320,13 @@ Partial Public Class IxtaLin
         calk_moc_chl_poz.Text = calk_moc_chl.Text
     End Sub
 
+    ' The heat pump's figures from "Dane podstawowe" are shown on the resistance page.
+    Private Sub moc_pompy_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles moc_pompy.TextChanged, cop_podst.TextChanged, pobor_en.TextChanged
+        opory_moc_grz.Text = moc_pompy.Text
+        opory_cop.Text = cop_podst.Text
+        opory_pobor_en.Text = pobor_en.Text
+    End Sub
+
 #End Region
 
 #Region "Usuwanie il osob i cwu"

@@ -289,5 +289,15 @@ Partial Public Class IxtaLin
         wydruk_srednica_rury.Text = wybrana_sr_rur.Text
     End Sub
 
+    ''' <summary>
+    ''' Main line: length × loss per metre in Pa, then with the local resistances in percent, and
+    ''' that in m H2O (divided by 10000, as for the vertical collector).
+    ''' </summary>
+    Private Sub opor_jedn_TextChanged(sender As Object, e As EventArgs) Handles opor_jedn.TextChanged, dlugosc_przew.TextChanged, opor_miejsc.TextChanged
+        opor_poj_petli.Text = Format(Math.Round(Val(dlugosc_przew.Text) * Val(opor_jedn.Text), 0), "### ###")
+        opor_podl_rozdzielacz.Text = Format(Math.Round(Val(opor_poj_petli.Text) * (1 + Val(opor_miejsc.Text) / 100), 0), "### ###")
+        opor_podl_mh20.Text = Val(opor_podl_rozdzielacz.Text) / 10000
+    End Sub
+
 
 End Class

@@ -72,7 +72,7 @@ Partial Public Class IxtaLin
         l25.Text = Math.Round(1 / ((2 * Math.Log10(chrop_25.Text / 3.7 - 4.52 / re25.Text * Math.Log10(7 / re25.Text + chrop_25.Text / 7))) ^ 2), 5)
 
     End Sub
-    Private Sub re32_TextChanged(sender As Object, e As EventArgs) Handles re32.TextChanged
+    Private Sub re32_TextChanged(sender As Object, e As EventArgs) Handles re32.TextChanged, re_pion32.TextChanged
         l32.Text = Math.Round(1 / ((2 * Math.Log10(chrop_32.Text / 3.7 - 4.52 / re32.Text * Math.Log10(7 / re32.Text + chrop_32.Text / 7))) ^ 2), 5)
         ' The l_pion32 value is worked out only when both fields hold numbers; otherwise it keeps
         ' its previous value. The l32 line above has no such check.
@@ -80,13 +80,13 @@ Partial Public Class IxtaLin
             l_pion32.Text = Math.Round(1 / ((2 * Math.Log10(chrop_pion32.Text / 3.7 - 4.52 / re_pion32.Text * Math.Log10(7 / re_pion32.Text + chrop_pion32.Text / 7))) ^ 2), 5)
         End If
     End Sub
-    Private Sub re40_TextChanged(sender As Object, e As EventArgs) Handles re40.TextChanged
+    Private Sub re40_TextChanged(sender As Object, e As EventArgs) Handles re40.TextChanged, re_pion40.TextChanged
         l40.Text = Math.Round(1 / ((2 * Math.Log10(chrop_40.Text / 3.7 - 4.52 / re40.Text * Math.Log10(7 / re40.Text + chrop_40.Text / 7))) ^ 2), 5)
         If (IsNumeric(chrop_pion40.Text) And IsNumeric(re_pion40.Text)) Then
             l_pion40.Text = Math.Round(1 / ((2 * Math.Log10(chrop_pion40.Text / 3.7 - 4.52 / re_pion40.Text * Math.Log10(7 / re_pion40.Text + chrop_pion40.Text / 7))) ^ 2), 5)
         End If
     End Sub
-    Private Sub re45_TextChanged(sender As Object, e As EventArgs) Handles re45.TextChanged
+    Private Sub re45_TextChanged(sender As Object, e As EventArgs) Handles re45.TextChanged, re_pion45.TextChanged
         l45.Text = Math.Round(1 / ((2 * Math.Log10(chrop_45.Text / 3.7 - 4.52 / re45.Text * Math.Log10(7 / re45.Text + chrop_45.Text / 7))) ^ 2), 5)
         If (IsNumeric(chrop_pion45.Text) And IsNumeric(re_pion45.Text)) Then
             l_pion45.Text = Math.Round(1 / ((2 * Math.Log10(chrop_pion45.Text / 3.7 - 4.52 / re_pion45.Text * Math.Log10(7 / re_pion45.Text + chrop_pion45.Text / 7))) ^ 2), 5)
@@ -244,6 +244,29 @@ Partial Public Class IxtaLin
     Private Sub l40_TextChanged(sender As Object, e As EventArgs) Handles l40.TextChanged
         opor_40.Text = Math.Round(((l40.Text * Val(opory_glikol_gsr.Text) * pr_przepl40.Text ^ 2) / (2 * sr_wew40.Text)), 1)
 
+    End Sub
+
+    ''' <summary>
+    ''' U-tube rows: Reynolds number from the velocity, and loss per metre from the friction
+    ''' factor, as pr_przepl32_Click and l32_TextChanged do for the main line.
+    ''' </summary>
+    Private Sub pr_przepl_pion32_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl_pion32.TextChanged
+        re_pion32.Text = Math.Round((sr_wew_pion32.Text * pr_przepl_pion32.Text) / Val(opory_glikol_lep.Text), 0)
+    End Sub
+    Private Sub pr_przepl_pion40_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl_pion40.TextChanged
+        re_pion40.Text = Math.Round((sr_wew_pion40.Text * pr_przepl_pion40.Text) / Val(opory_glikol_lep.Text), 0)
+    End Sub
+    Private Sub pr_przepl_pion45_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl_pion45.TextChanged
+        re_pion45.Text = Math.Round((sr_wew_pion45.Text * pr_przepl_pion45.Text) / Val(opory_glikol_lep.Text), 0)
+    End Sub
+    Private Sub l_pion32_TextChanged(sender As Object, e As EventArgs) Handles l_pion32.TextChanged
+        opor_pion32.Text = Math.Round(((l_pion32.Text * Val(opory_glikol_gsr.Text) * pr_przepl_pion32.Text ^ 2) / (2 * sr_wew_pion32.Text)), 1)
+    End Sub
+    Private Sub l_pion40_TextChanged(sender As Object, e As EventArgs) Handles l_pion40.TextChanged
+        opor_pion40.Text = Math.Round(((l_pion40.Text * Val(opory_glikol_gsr.Text) * pr_przepl_pion40.Text ^ 2) / (2 * sr_wew_pion40.Text)), 1)
+    End Sub
+    Private Sub l_pion45_TextChanged(sender As Object, e As EventArgs) Handles l_pion45.TextChanged
+        opor_pion45.Text = Math.Round(((l_pion45.Text * Val(opory_glikol_gsr.Text) * pr_przepl_pion45.Text ^ 2) / (2 * sr_wew_pion45.Text)), 1)
     End Sub
 
 End Class
