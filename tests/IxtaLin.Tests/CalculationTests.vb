@@ -36,18 +36,19 @@ Public Class CalculationTests
         End Using
     End Sub
 
-    ' The duty of 7.5 kW with 3.8 kJ/(kg K) and 3 K gives 0.658 kg/s through the main pipe.
+    ' The duty of 7.5 kW with 3.84 kJ/(kg K) and 3 K gives 0.651 kg/s through the main pipe.
     <Fact>
     Public Sub MainPipeTableAndChosenSize()
         Using f = OpenMainWindow()
             f.ComboBox1.SelectedIndex = 1
             f.moc_chl_pompy.Text = "7.5"
+            f.combo_glikol.SelectedIndex = 4
             f.check_podzial_instalacji.Checked = True
             f.check_podzial_instalacji.Checked = False
-            Assert.Equal("0.658", f.przeplyw_kgs.Text)
+            Assert.Equal("0.651", f.przeplyw_kgs.Text)
             Assert.Equal("0.0262", f.sr_wew32.Text)
-            Assert.Equal("1.16", f.pr_przepl32.Text)
-            Assert.Equal("7598", f.re32.Text)
+            Assert.Equal("1.17", f.pr_przepl32.Text)
+            Assert.Equal("5285", f.re32.Text)
             Assert.Equal("0.1636", f.sr_wew200.Text)
             Assert.Equal("0.03", f.pr_przepl200.Text)
             Assert.True(CDbl(f.opor_200.Text) > 0)
@@ -67,24 +68,27 @@ Public Class CalculationTests
     <InlineData("1.2", "Niezalecana", "Red")>
     Public Sub VelocityBandsGiveTheRecommendation(ByVal velocity As String, ByVal advice As String, ByVal colour As String)
         Using f = OpenMainWindow()
+            f.combo_glikol.SelectedIndex = 4
             f.pr_przepl90.Text = velocity
             Assert.Equal(advice, f.sprawdz_sr90.Text)
             Assert.Equal(Color.FromName(colour), f.sprawdz_sr90.BackColor)
-            Assert.Equal(Math.Round(0.0736 * CDbl(velocity) / 0.000004), CDbl(f.re90.Text))
+            Assert.Equal(Math.Round(0.0736 * CDbl(velocity) / 0.0000058), CDbl(f.re90.Text))
         End Using
     End Sub
 
-    ' 0.526 kg/s over 4 circuits; 32x2.9 at 100 m per circuit.
+    ' 0.651 kg/s over 4 circuits; 32x2.9 at 100 m per circuit.
     <Fact>
     Public Sub HorizontalCircuitsAndLocalResistances()
         Using f = OpenMainWindow()
             f.ComboBox1.SelectedIndex = 0
-            Assert.Equal("0.132", f.przeplyw_kgs_poz.Text)
-            Assert.Equal("0.23", f.przepl_poz32.Text)
-            Assert.Equal("0.1", f.przepl_poz50.Text)
+            f.moc_chl_pompy.Text = "7.5"
+            f.combo_glikol.SelectedIndex = 4
+            Assert.Equal("0.163", f.przeplyw_kgs_poz.Text)
+            Assert.Equal("0.29", f.przepl_poz32.Text)
+            Assert.Equal("0.12", f.przepl_poz50.Text)
             Assert.Equal(f.opor_poz32.Text, f.opor_jedn_poz.Text)
-            Assert.Equal("57.1", f.opor_poz32.Text)
-            Assert.Equal("5 710", f.opor_poj_petli_poz.Text)
+            Assert.Equal("93.6", f.opor_poz32.Text)
+            Assert.Equal("9 360", f.opor_poj_petli_poz.Text)
             Click(f.Button12) : Click(f.Button12) : Click(f.Button13)
             Assert.Equal("1", f.opory_miejsc_poz.Text)
         End Using
@@ -94,6 +98,8 @@ Public Class CalculationTests
     Public Sub VerticalRiserPipes()
         Using f = OpenMainWindow()
             f.ComboBox1.SelectedIndex = 1
+            f.moc_chl_pompy.Text = "7.5"
+            f.combo_glikol.SelectedIndex = 4
             f.RadioButton9.Checked = True
             f.sr_odl_odw_rury.Text = "10"
             Assert.Equal("40", f.dl_rur_rozejsc.Text)
@@ -101,7 +107,7 @@ Public Class CalculationTests
             f.max_odl_odw_rury.Text = "20"
             f.RadioButton10.Checked = True
             Assert.Equal("50x4.6", f.sr_rury_rozejsc.Text)
-            Assert.Equal("520", f.opor_rury_najniek.Text)
+            Assert.Equal("1516", f.opor_rury_najniek.Text)
             Assert.Equal("52.4", f.poj_glikolu_rury.Text)
             f.RadioButton12.Checked = True
             Assert.Equal("45x4.1", f.sr_rury_rozejsc.Text)
@@ -115,18 +121,19 @@ Public Class CalculationTests
             f.ComboBox1.SelectedIndex = 1
             f.moc_chl_pompy.Text = "7.5"
             f.ile_obiegow.Text = "4"
+            f.combo_glikol.SelectedIndex = 4
             f.check_podzial_instalacji.Checked = True
             f.check_podzial_instalacji.Checked = False
             Assert.Equal("4", f.podzial_il_odwiertow.Text)
-            Assert.Equal("0.658", f.przeplyw_kgs.Text)
+            Assert.Equal("0.651", f.przeplyw_kgs.Text)
             f.check_podzial_instalacji.Checked = True
             f.podzial_oblicz_dla_il_odwiertow.Text = "2"
             Assert.Equal("2", f.podzial_udzial_pompy.Text)
             Assert.Equal("3.8", f.opory_moc_dz_po_podziale.Text)
-            Assert.Equal("0.333", f.przeplyw_kgs.Text)
-            Assert.Equal("0.083", f.przeplyw_ururka_pion.Text)
+            Assert.Equal("0.33", f.przeplyw_kgs.Text)
+            Assert.Equal("0.082", f.przeplyw_ururka_pion.Text)
             f.check_podzial_instalacji.Checked = False
-            Assert.Equal("0.658", f.przeplyw_kgs.Text)
+            Assert.Equal("0.651", f.przeplyw_kgs.Text)
             Assert.Equal("4", f.il_odwiertow_pion.Text)
         End Using
     End Sub
@@ -135,12 +142,14 @@ Public Class CalculationTests
     Public Sub TotalsWithExtraResistanceAndVolume()
         Using f = OpenMainWindow()
             f.ComboBox1.SelectedIndex = 1
+            f.moc_chl_pompy.Text = "7.5"
+            f.combo_glikol.SelectedIndex = 4
             f.RadioButton10.Checked = True
             f.sr_odl_odw_rury.Text = "10"
             f.max_odl_odw_rury.Text = "20"
             Click(f.Button14)
             Dim total As Decimal = CDec(f.opory_razem_mh2o.Text)
-            Assert.Equal("0.052", f.opor_rury_mh2o.Text)
+            Assert.Equal("0.1516", f.opor_rury_mh2o.Text)
             Assert.Equal(Math.Round(total * 9806.65D, 2), CDec(f.opory_razem_pa.Text))
             f.opory_inne_mh2o.Text = "1.5"
             Assert.Equal(total + 1.5D, CDec(f.opory_razem_mh2o_z_inne.Text))
