@@ -75,6 +75,8 @@ Partial Public Class IxtaLin
             wydruk_cop.Text = cop_podst.Text
             wydruk_pobor_en.Text = pobor_en.Text
             wydruk_czas_pracy_pompy.Text = czas_pracy_pompy.Text
+            wydruk_dl_przew_dobieg.Text = dlugosc_przew.Text
+            wydruk_rodzaj_rury.Text = ComboBox2.Text
 
         End If
 
