@@ -137,6 +137,74 @@ Partial Public Class IxtaLin
         End Select
     End Sub
 
+    ''' <summary>
+    ''' Collector area = cooling power in W / yield of the checked soil in W/m², rounded up, e.g.
+    ''' 6000 / 25 = 240 m². No soil checked or no number leaves it as it is.
+    ''' </summary>
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        Dim wydajnosc As Double
+        If RadioButton5.Checked = True Then
+            wydajnosc = Val(grunt_suchy_radio_poz.Text)
+        ElseIf RadioButton4.Checked = True Then
+            wydajnosc = Val(grunt_spoisty_radio_poz.Text)
+        ElseIf RadioButton3.Checked = True Then
+            wydajnosc = Val(grunt_wodonosny_radio_poz.Text)
+        ElseIf RadioButton2.Checked = True Then
+            wydajnosc = Val(war_wlas_poz.Text)
+        End If
+        If wydajnosc > 0 And Val(calk_moc_chl.Text) > 0 Then
+            pow_przewodow_poz.Text = Math.Ceiling(Val(calk_moc_chl.Text) * 1000 / wydajnosc)
+            ComboBox1_SelectedIndexChanged(ComboBox1, EventArgs.Empty)
+        End If
+    End Sub
+
+    Private Sub wybor_rozstaw_poz_SelectedIndexChanged(sender As Object, e As EventArgs) Handles wybor_rozstaw_poz32.SelectedIndexChanged, wybor_rozstaw_poz40.SelectedIndexChanged, wybor_rozstaw_poz45.SelectedIndexChanged
+        rozstaw_poz32 = Val(wybor_rozstaw_poz32.Text)
+        rozstaw_poz40 = Val(wybor_rozstaw_poz40.Text)
+        rozstaw_poz45 = Val(wybor_rozstaw_poz45.Text)
+    End Sub
+
+    ''' <summary>
+    ''' The checked row gives the circuits' pipe: its outer diameter and wall from the pipe table.
+    ''' </summary>
+    Private Sub RadioButton7_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton7.CheckedChanged, RadioButton6.CheckedChanged, RadioButton11.CheckedChanged
+        If RadioButton7.Checked = True Then
+            sr_rur_poz_gr.Text = gr_poz1_32.Text
+            sr_rur_poz.Text = sr_zew_poz32.Text
+        ElseIf RadioButton6.Checked = True Then
+            sr_rur_poz_gr.Text = gr_poz1_40.Text
+            sr_rur_poz.Text = sr_zew_poz40.Text
+        ElseIf RadioButton11.Checked = True Then
+            sr_rur_poz_gr.Text = gr_poz1_45.Text
+            sr_rur_poz.Text = sr_zew_poz45.Text
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Total pipe length = area / spacing of the checked row, e.g. 240 / 0.5 = 480 m. It is split
+    ''' into circuits no longer than the own length when ticked, else 100 m: 480 m gives 5 circuits
+    ''' of 96 m. "Opory" takes both, so the circuit flow and loss follow.
+    ''' </summary>
+    Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        Dim rozstaw As Decimal = If(RadioButton7.Checked, rozstaw_poz32, If(RadioButton6.Checked, rozstaw_poz40, If(RadioButton11.Checked, rozstaw_poz45, 0D)))
+        Dim dl_max As Double = 100
+        If check_wynik_obieg_m_poz_war_wlas.Checked = True Then
+            dl_max = Val(wynik_obieg_m_poz_war_wlas.Text)
+        End If
+        If rozstaw > 0 And dl_max > 0 And Val(pow_przewodow_poz.Text) > 0 Then
+            calk_dl_sol_poz.Text = Math.Ceiling(Val(pow_przewodow_poz.Text) / rozstaw)
+            wynik_obieg_sol_poz.Text = Math.Ceiling(Val(calk_dl_sol_poz.Text) / dl_max)
+            wynik_obieg_m_poz.Text = Math.Ceiling(Val(calk_dl_sol_poz.Text) / Val(wynik_obieg_sol_poz.Text))
+            il_obiegow_poz.Text = wynik_obieg_sol_poz.Text
+            dl_obiegu_poz.Text = wynik_obieg_m_poz.Text
+            ComboBox1_SelectedIndexChanged(ComboBox1, EventArgs.Empty)
+        End If
+    End Sub
+
+    Private Sub zalecane_rozstawy_poz_Click(sender As Object, e As EventArgs) Handles zalecane_rozstawy_poz.Click
+        GroupBox31.Visible = True
+    End Sub
+
     Private Sub sr_wew_poz25_TextChanged(sender As Object, e As EventArgs) Handles sr_wew_poz25.TextChanged
         Dim liczba5 As Decimal
         ' 0.000001 divided by the inner diameter is the relative roughness used in the friction
@@ -289,7 +357,7 @@ Partial Public Class IxtaLin
         End If
     End Sub
 
-    Private Sub opor_jedn_poz_Click(sender As Object, e As EventArgs) Handles opor_jedn_poz.TextChanged
+    Private Sub opor_jedn_poz_Click(sender As Object, e As EventArgs) Handles opor_jedn_poz.TextChanged, dl_obiegu_poz.TextChanged
         ' Loop length × loss per metre, rounded to a whole number. The space in the format is a
         ' literal before the last three digits, so 12345 shows as "12 345". Val reads an empty
         ' length as 0.

@@ -281,8 +281,8 @@ Partial Public Class IxtaLin
         If opor_podl_mh20.Text <> "" And IsNumeric(opor_kolektor_mh2o_pion.Text) And opor_rury_mh2o.Text <> "" And glikol_poj.Text <> "" And glikol_pion.Text <> "" And poj_glikolu_rury.Text <> "" Then
             ' Vertical collector value = depth × unit resistance × 2, then divided by 10000.
             ' Example: 100 × 120 × 2 = 24000, which gives 2.4. Only opor_kolektor_mh2o_pion is
-            ' checked as numeric; the depth and unit resistance are not.
-            opor_jedna_ururka_pion.Text = gleb_odwiertu_pion.Text * opor_ururka_pion.Text * 2
+            ' checked as numeric; a depth not yet sized reads as 0, the unit resistance is not checked.
+            opor_jedna_ururka_pion.Text = Val(gleb_odwiertu_pion.Text) * opor_ururka_pion.Text * 2
             opor_kolektor_mh2o_pion.Text = opor_jedna_ururka_pion.Text / 10000
             opory_razem_mh2o.Text = Math.Round(Decimal.Parse(opor_podl_mh20.Text) + Decimal.Parse(opor_kolektor_mh2o_pion.Text) + Decimal.Parse(opor_rury_mh2o.Text), 2)
             glikol_razem.Text = Math.Round(Decimal.Parse(glikol_poj.Text) + Decimal.Parse(glikol_pion.Text) + Decimal.Parse(poj_glikolu_rury.Text), 0)

@@ -210,7 +210,7 @@ Partial Public Class IxtaLin
                     wydruk_pow_kolektora_poz.Text = pow_przewodow_poz.Text
                     dl_obiegu_poz.Text = wynik_obieg_m_poz_war_wlas.Text
                 End If
-                wydruk_rozst_prow_przewodow_poz.Text = Val(rozstaw_poz32)
+                wydruk_rozst_prow_przewodow_poz.Text = Val(If(RadioButton6.Checked, rozstaw_poz40, If(RadioButton11.Checked, rozstaw_poz45, rozstaw_poz32)))
                 wydruk_calk_dl_przew_poz.Text = calk_dl_sol_poz.Text
                 wydruk_il_obiegow_poz.Text = wynik_obieg_sol_poz.Text
                 wydruk_dl_poj_obiegu_poz.Text = wynik_obieg_m_poz.Text

@@ -268,6 +268,45 @@ Partial Public Class IxtaLin
             glikol_razem.Text = Math.Round(Decimal.Parse(glikol_poj.Text) + Decimal.Parse(glikol_pion.Text) + Decimal.Parse(poj_glikolu_rury.Text), 0)
         End If
     End Sub
+
+    ''' <summary>
+    ''' Required total borehole length = cooling power in W / yield of the checked soil in W/m,
+    ''' rounded up, e.g. 6000 / 50 = 120 m. No soil checked or no number leaves it as it is.
+    ''' </summary>
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Dim wydajnosc As Double
+        If radio_zle.Checked = True Then
+            wydajnosc = Val(grunt_zle_pion.Text)
+        ElseIf radio_sr.Checked = True Then
+            wydajnosc = Val(grunt_sr_pion.Text)
+        ElseIf radio_norm.Checked = True Then
+            wydajnosc = Val(grunt_norm_pion.Text)
+        ElseIf RadioButton1.Checked = True Then
+            wydajnosc = Val(wart_wlas.Text)
+        End If
+        If wydajnosc > 0 And Val(calk_moc_chl.Text) > 0 Then
+            gleb_odwiertu.Text = Math.Ceiling(Val(calk_moc_chl.Text) * 1000 / wydajnosc)
+            ComboBox1_SelectedIndexChanged(ComboBox1, EventArgs.Empty)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The depth accepted for the calculation is the depth limit of one borehole: 120 m at 50 m
+    ''' needs 3 boreholes. The accepted number shares the total, 120 m / 2 = 60 m each, and 2 × 50 m
+    ''' against 120 m shows 20 m of undersizing.
+    ''' </summary>
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
+        If Val(przyjeto_do_obl.Text) > 0 Then
+            ile_odwiertow.Text = Math.Ceiling(Val(gleb_odwiertu.Text) / Val(przyjeto_do_obl.Text))
+        End If
+        If Val(ile_obiegow.Text) > 0 Then
+            gleb_obiegow.Text = Math.Ceiling(Val(gleb_odwiertu.Text) / Val(ile_obiegow.Text))
+            wynik_pary.Text = ile_obiegow.Text
+        End If
+        niedowym.Text = Val(gleb_odwiertu.Text) - Val(przyjeto_do_obl.Text) * Val(ile_obiegow.Text)
+        niedowym.Visible = Val(przyjeto_do_obl.Text) > 0 And Val(niedowym.Text) > 0
+        ComboBox1_SelectedIndexChanged(ComboBox1, EventArgs.Empty)
+    End Sub
 #End Region
 
 #Region "Zmiana stałych w oporach kolektor dla odwiertów pod kątem"

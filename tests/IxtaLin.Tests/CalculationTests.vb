@@ -23,6 +23,7 @@ Public Class CalculationTests
     <Fact>
     Public Sub CollectorTypeShowsItsPagesAndPrintout()
         Using f = OpenMainWindow()
+            f.RadioButton7.Checked = True
             f.ComboBox1.SelectedIndex = 0
             Assert.Contains(f.tab_main_poziomy, f.TabControl1.TabPages.Cast(Of TabPage))
             Assert.DoesNotContain(f.tab_main_pionowy, f.TabControl1.TabPages.Cast(Of TabPage))
@@ -78,6 +79,7 @@ Public Class CalculationTests
     <Fact>
     Public Sub HorizontalCircuitsAndLocalResistances()
         Using f = OpenMainWindow()
+            f.RadioButton7.Checked = True : f.il_obiegow_poz.Text = "4" : f.dl_obiegu_poz.Text = "100"
             f.ComboBox1.SelectedIndex = 0
             Assert.Equal("0.132", f.przeplyw_kgs_poz.Text)
             Assert.Equal("0.23", f.przepl_poz32.Text)
