@@ -25,6 +25,7 @@ Public Class CalculationTests
     <Fact>
     Public Sub CollectorTypeShowsItsPagesAndPrintout()
         Using f = OpenMainWindow()
+            f.RadioButton7.Checked = True
             f.ComboBox1.SelectedIndex = 0
             Assert.Contains(f.tab_main_poziomy, f.TabControl1.TabPages.Cast(Of TabPage))
             Assert.DoesNotContain(f.tab_main_pionowy, f.TabControl1.TabPages.Cast(Of TabPage))
@@ -82,6 +83,7 @@ Public Class CalculationTests
     <Fact>
     Public Sub HorizontalCircuitsAndLocalResistances()
         Using f = OpenMainWindow()
+            f.RadioButton7.Checked = True : f.il_obiegow_poz.Text = "4" : f.dl_obiegu_poz.Text = "100"
             f.ComboBox1.SelectedIndex = 0
             f.moc_chl_pompy.Text = "7.5"
             f.combo_glikol.SelectedIndex = 4
