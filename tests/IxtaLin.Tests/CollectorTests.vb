@@ -46,6 +46,8 @@ Public Class CollectorTests
     Public Sub HorizontalCollectorFromSoilAndSpacing()
         Using f = OpenMainWindow()
             f.ComboBox1.SelectedIndex = 0
+            f.moc_chl_pompy.Text = "7.5"
+            f.combo_glikol.SelectedIndex = 1
             f.calk_moc_chl.Text = "6"
             f.RadioButton4.Checked = True
             Click(f.Button6)

@@ -62,6 +62,7 @@ Public Class OporyTests
     <Fact>
     Public Sub VerticalUTubeAndRiserReynoldsAndUnitLoss()
         Using f = OpenMainWindow()
+            f.przyjeto_do_obl.Text = "100"
             f.ComboBox1.SelectedIndex = 1
             f.moc_chl_pompy.Text = "7.5"
             f.wybor_sr_ururka_pion32.Checked = True
@@ -84,7 +85,11 @@ Public Class OporyTests
     ' 4 circuits of 100 m of 32x2.9 and 10 % of local resistances.
     <Fact>
     Public Sub HorizontalCircuitsLossInMetresOfWater()
-        Using f = OpenWithGlycol(0)
+        Using f = OpenMainWindow()
+            f.RadioButton7.Checked = True : f.il_obiegow_poz.Text = "4" : f.dl_obiegu_poz.Text = "100"
+            f.ComboBox1.SelectedIndex = 0
+            f.moc_chl_pompy.Text = "7.5"
+            f.combo_glikol.SelectedIndex = 1
             f.opory_miejsc_poz.Text = "10"
             Assert.Equal("8 610", f.opor_poj_petli_poz.Text)
             Assert.Equal("9 471", f.opor_kolektora_pa_poz.Text)
