@@ -55,9 +55,10 @@ Partial Public Class IxtaLin
         If TabControl1.SelectedTab Is tab_main_wydruk Then
 
 
-            ' Raises Button14's Click handlers, so the summary is refreshed before the date and
-            ' glycol type are copied onto it.
-            Button14.PerformClick()
+            ' Runs Button14's Click handler, so the summary is refreshed before the date and
+            ' glycol type are copied onto it. PerformClick would do nothing here, as Button14's
+            ' page is hidden once this page is shown.
+            Button14_Click(Button14, EventArgs.Empty)
             ' A Date with no time part converts to a date-only string in the current culture.
             data_wydruku.Text = Date.Today
             wydruk_rodzaj_glikolu.Text = combo_glikol.Text

@@ -79,6 +79,8 @@ Public Class OporyTests
             Assert.Equal("35.4", f.opor50_rury.Text)
             Assert.Equal("0.1416", f.opor_rury_mh2o.Text)
             Assert.Equal("1.86", f.opory_razem_mh2o.Text)
+            f.TabControl1.SelectedTab = f.tab_main_wydruk
+            Assert.Equal("1.86", f.wydruk_mh2o.Text)
         End Using
     End Sub
 
