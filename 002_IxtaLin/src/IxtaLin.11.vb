@@ -317,8 +317,8 @@ Partial Public Class IxtaLin
 
     End Sub
 
-    Private Sub opor_ururka_pion_TextChanged(sender As Object, e As EventArgs) Handles opor_ururka_pion.TextChanged
-        ' A new loss per U-tube metre reaches the borehole loss and the totals, as above.
+    Private Sub opor_ururka_pion_TextChanged(sender As Object, e As EventArgs) Handles opor_ururka_pion.TextChanged, opor_rury_mh2o.TextChanged
+        ' A new loss per U-tube metre, or of the risers, reaches the borehole loss and the totals, as above.
         If Val(opor_ururka_pion.Text) > 0 Then poj_glikolu_rury_TextChanged(sender, e)
     End Sub
 

@@ -153,17 +153,17 @@ Partial Public Class IxtaLin
                     ' An empty per-metre glycol value leaves the previous riser pipe volume in
                     ' place.
                     If String.IsNullOrEmpty(glikol_rury40.Text) = False Then
-                        poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury40.Text
+                        poj_glikolu_rury.Text = Val(dl_rur_rozejsc.Text) * glikol_rury40.Text
                     End If
                 ElseIf RadioButton12.Checked = True Then
                     opor_jedn_rury.Text = opor45_rury.Text
                     If String.IsNullOrEmpty(glikol_rury45.Text) = False Then
-                        poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury45.Text
+                        poj_glikolu_rury.Text = Val(dl_rur_rozejsc.Text) * glikol_rury45.Text
                     End If
                 ElseIf RadioButton10.Checked = True Then
                     opor_jedn_rury.Text = opor50_rury.Text
                     If String.IsNullOrEmpty(glikol_rury50.Text) = False Then
-                        poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury50.Text
+                        poj_glikolu_rury.Text = Val(dl_rur_rozejsc.Text) * glikol_rury50.Text
                     End If
                 End If
 

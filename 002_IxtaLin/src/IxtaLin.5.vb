@@ -140,17 +140,17 @@ Partial Public Class IxtaLin
                 If glikol_rury40.Text <> "" Then
                     ' Pipe glycol is pipe length times volume per metre for the selected diameter,
                     ' e.g. 40 × 0.83 = 33.2.
-                    poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury40.Text
+                    poj_glikolu_rury.Text = Val(dl_rur_rozejsc.Text) * glikol_rury40.Text
                 End If
             ElseIf RadioButton12.Checked = True Then
                 opor_jedn_rury.Text = opor45_rury.Text
                 If glikol_rury45.Text <> "" Then
-                    poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury45.Text
+                    poj_glikolu_rury.Text = Val(dl_rur_rozejsc.Text) * glikol_rury45.Text
                 End If
             ElseIf RadioButton10.Checked = True Then
                 opor_jedn_rury.Text = opor50_rury.Text
                 If glikol_rury50.Text <> "" Then
-                    poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury50.Text
+                    poj_glikolu_rury.Text = Val(dl_rur_rozejsc.Text) * glikol_rury50.Text
                 End If
             End If
 

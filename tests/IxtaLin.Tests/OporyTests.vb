@@ -58,7 +58,7 @@ Public Class OporyTests
         End Using
     End Sub
 
-    ' 0.685 kg/s over 2 boreholes with 2 U-tubes 32x2.9 each, risers 50x4.6 of 40 m, up to 20 m away.
+    ' 0.685 kg/s over 2 boreholes with 2 U-tubes 32x2.9 each, risers 50x4.6 (chosen before their length) of 40 m, up to 20 m away.
     <Fact>
     Public Sub VerticalUTubeAndRiserReynoldsAndUnitLoss()
         Using f = OpenMainWindow()
@@ -67,9 +67,9 @@ Public Class OporyTests
             f.moc_chl_pompy.Text = "7.5"
             f.wybor_sr_ururka_pion32.Checked = True
             f.RadioButton10.Checked = True
+            f.combo_glikol.SelectedIndex = 1
             f.sr_odl_odw_rury.Text = "10"
             f.max_odl_odw_rury.Text = "20"
-            f.combo_glikol.SelectedIndex = 1
             Assert.Equal("0.3", f.pr_przepl_pion32.Text)
             Assert.Equal("2183", f.re_pion32.Text)
             Assert.Equal("86.1", f.opor_pion32.Text)
