@@ -377,9 +377,11 @@ Partial Public Class IxtaLin
     Private Sub Button13_Click(sender As Object, e As EventArgs) Handles Button13.Click
         opory_miejsc_poz.Text = Val(opory_miejsc_poz.Text) - 1
     End Sub
+
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
         opor_miejsc.Text = Val(opor_miejsc.Text) - 1
     End Sub
+
     Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
         opor_miejsc.Text = Val(opor_miejsc.Text) + 1
     End Sub

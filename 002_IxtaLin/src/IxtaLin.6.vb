@@ -367,6 +367,13 @@ Partial Public Class IxtaLin
         End If
     End Sub
 
+    ' The heat pump's figures from "Dane podstawowe" are shown on the resistance page.
+    Private Sub moc_pompy_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles moc_pompy.TextChanged, cop_podst.TextChanged, pobor_en.TextChanged
+        opory_moc_grz.Text = moc_pompy.Text
+        opory_cop.Text = cop_podst.Text
+        opory_pobor_en.Text = pobor_en.Text
+    End Sub
+
     Private Sub zwieksz_moc_poz_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zwieksz_moc_poz.TextChanged
         zwieksz_moc.Text = zwieksz_moc_poz.Text
     End Sub
@@ -404,13 +411,6 @@ Partial Public Class IxtaLin
     Private Sub zapotrz_razem_Oblicz(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zapotrz_rok.TextChanged, zapotrz_en_rok.TextChanged
         zapotrz_razem.Text = Val(zapotrz_rok.Text) + Val(zapotrz_en_rok.Text)
     End Sub
-    ' The heat pump's figures from "Dane podstawowe" are shown on the resistance page.
-    Private Sub moc_pompy_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles moc_pompy.TextChanged, cop_podst.TextChanged, pobor_en.TextChanged
-        opory_moc_grz.Text = moc_pompy.Text
-        opory_cop.Text = cop_podst.Text
-        opory_pobor_en.Text = pobor_en.Text
-    End Sub
-
 #End Region
 
 #Region "Usuwanie il osob i cwu"
