@@ -181,6 +181,26 @@ Partial Public Class IxtaLin
     End Sub
 
     ''' <summary>
+    ''' The checked U-tube gives the boreholes' pipe from its row, as for the circuits; the
+    ''' printout follows it also when it is chosen after the sizing.
+    ''' </summary>
+    Private Sub wybor_sr_ururka_pion_CheckedChanged(sender As Object, e As EventArgs) Handles wybor_sr_ururka_pion32.CheckedChanged, wybor_sr_ururka_pion40.CheckedChanged, wybor_sr_ururka_pion45.CheckedChanged
+        If wybor_sr_ururka_pion32.Checked = True Then
+            sr_rur_pion_gr.Text = gr_pion1_32.Text
+            sr_rur_pion.Text = sr_zew_pion32.Text
+        ElseIf wybor_sr_ururka_pion40.Checked = True Then
+            sr_rur_pion_gr.Text = gr_pion1_40.Text
+            sr_rur_pion.Text = sr_zew_pion40.Text
+        ElseIf wybor_sr_ururka_pion45.Checked = True Then
+            sr_rur_pion_gr.Text = gr_pion1_45.Text
+            sr_rur_pion.Text = sr_zew_pion45.Text
+        End If
+        If ComboBox1.SelectedIndex = 1 Then
+            wydruk_sr_rury_pion.Text = sr_rur_pion.Text + "x" + sr_rur_pion_gr.Text
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Total pipe length = area / spacing of the checked row, e.g. 240 / 0.5 = 480 m. It is split
     ''' into circuits no longer than the own length when ticked, else 100 m: 480 m gives 5 circuits
     ''' of 96 m. "Opory" takes both, so the circuit flow and loss follow.

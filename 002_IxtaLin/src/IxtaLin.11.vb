@@ -33,6 +33,11 @@ Partial Public Class IxtaLin
 
                 poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury50.Text
             End If
+        ElseIf ComboBox1.SelectedIndex = 1 And Val(dl_rur_rozejsc.Text) > 0 And RadioButton12.Checked Then
+            If Not String.IsNullOrEmpty(glikol_rury45.Text) Then
+
+                poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury45.Text
+            End If
         End If
 
     End Sub

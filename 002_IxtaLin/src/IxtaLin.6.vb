@@ -305,6 +305,7 @@ Partial Public Class IxtaLin
         End If
         niedowym.Text = Val(gleb_odwiertu.Text) - Val(przyjeto_do_obl.Text) * Val(ile_obiegow.Text)
         niedowym.Visible = Val(przyjeto_do_obl.Text) > 0 And Val(niedowym.Text) > 0
+        Label39.Visible = niedowym.Visible
         ComboBox1_SelectedIndexChanged(ComboBox1, EventArgs.Empty)
     End Sub
 #End Region

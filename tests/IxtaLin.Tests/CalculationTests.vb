@@ -25,7 +25,7 @@ Public Class CalculationTests
     <Fact>
     Public Sub CollectorTypeShowsItsPagesAndPrintout()
         Using f = OpenMainWindow()
-            f.RadioButton7.Checked = True
+            f.RadioButton7.Checked = True : f.wybor_sr_ururka_pion32.Checked = True
             f.ComboBox1.SelectedIndex = 0
             Assert.Contains(f.tab_main_poziomy, f.TabControl1.TabPages.Cast(Of TabPage))
             Assert.DoesNotContain(f.tab_main_pionowy, f.TabControl1.TabPages.Cast(Of TabPage))

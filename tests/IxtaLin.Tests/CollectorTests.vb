@@ -35,9 +35,10 @@ Public Class CollectorTests
             Assert.Equal("3", f.ile_odwiertow.Text)
             Assert.True(f.niedowym.Visible)
             Assert.Equal("20", f.niedowym.Text)
+            Assert.True(f.Label39.Visible)
             f.ile_obiegow.Text = "3"
             Click(f.Button5)
-            Assert.False(f.niedowym.Visible)
+            Assert.False(f.niedowym.Visible Or f.Label39.Visible)
         End Using
     End Sub
 

@@ -84,6 +84,26 @@ Public Class OporyTests
         End Using
     End Sub
 
+    ' Boreholes sized, then the 40 mm U-tube, and 45 mm risers before their 10 m to 2 boreholes: 40 m × 1.06 l/m.
+    <Fact>
+    Public Sub UTubeAndRiserChosenAfterTheSizingReachTotalAndPrintout()
+        Using f = OpenWithGlycol(1)
+            f.calk_moc_chl.Text = "6" : f.radio_sr.Checked = True
+            Click(f.Button4)
+            f.ile_obiegow.Text = "2"
+            Click(f.Button5)
+            f.wybor_sr_ururka_pion40.Checked = True
+            f.RadioButton12.Checked = True
+            f.sr_odl_odw_rury.Text = "10"
+            Assert.Equal("40 3.7", f.sr_rur_pion.Text & " " & f.sr_rur_pion_gr.Text)
+            Assert.Equal(42.4D, CDec(f.poj_glikolu_rury.Text))
+            Assert.Equal(Math.Round(CDec(f.glikol_poj.Text) + CDec(f.glikol_pion.Text) + 42.4D, 0), CDec(f.glikol_razem.Text))
+            f.TabControl1.SelectedTab = f.tab_main_wydruk
+            Assert.Equal("40x3.7", f.wydruk_sr_rury_pion.Text)
+            Assert.Equal(f.glikol_razem.Text, f.wydruk_ile_glikolu.Text)
+        End Using
+    End Sub
+
     ' 4 circuits of 100 m of 32x2.9 and 10 % of local resistances.
     <Fact>
     Public Sub HorizontalCircuitsLossInMetresOfWater()
