@@ -42,10 +42,7 @@ Public Class CalculationTests
     ' The duty of 7.5 kW with 3.84 kJ/(kg K) and 3 K gives 0.651 kg/s through the main pipe.
     <Fact>
     Public Sub MainPipeTableAndChosenSize()
-        Using f = OpenMainWindow()
-            f.ComboBox1.SelectedIndex = 1
-            f.moc_chl_pompy.Text = "7.5"
-            f.combo_glikol.SelectedIndex = 4
+        Using f = OpenWithGlycol(1, 4)
             f.check_podzial_instalacji.Checked = True
             f.check_podzial_instalacji.Checked = False
             Assert.Equal("0.651", f.przeplyw_kgs.Text)
@@ -100,10 +97,7 @@ Public Class CalculationTests
 
     <Fact>
     Public Sub VerticalRiserPipes()
-        Using f = OpenMainWindow()
-            f.ComboBox1.SelectedIndex = 1
-            f.moc_chl_pompy.Text = "7.5"
-            f.combo_glikol.SelectedIndex = 4
+        Using f = OpenWithGlycol(1, 4)
             f.RadioButton9.Checked = True
             f.sr_odl_odw_rury.Text = "10"
             Assert.Equal("40", f.dl_rur_rozejsc.Text)
@@ -144,10 +138,7 @@ Public Class CalculationTests
 
     <Fact>
     Public Sub TotalsWithExtraResistanceAndVolume()
-        Using f = OpenMainWindow()
-            f.ComboBox1.SelectedIndex = 1
-            f.moc_chl_pompy.Text = "7.5"
-            f.combo_glikol.SelectedIndex = 4
+        Using f = OpenWithGlycol(1, 4)
             f.RadioButton10.Checked = True
             f.sr_odl_odw_rury.Text = "10"
             f.max_odl_odw_rury.Text = "20"

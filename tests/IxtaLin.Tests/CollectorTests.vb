@@ -45,10 +45,7 @@ Public Class CollectorTests
     ' 6 kW at 25 W/m² → 240 m²; Ø40 at 0.5 m → 480 m in 5 circuits of 96 m.
     <Fact>
     Public Sub HorizontalCollectorFromSoilAndSpacing()
-        Using f = OpenMainWindow()
-            f.ComboBox1.SelectedIndex = 0
-            f.moc_chl_pompy.Text = "7.5"
-            f.combo_glikol.SelectedIndex = 1
+        Using f = OpenWithGlycol(0)
             f.calk_moc_chl.Text = "6"
             f.RadioButton4.Checked = True
             Click(f.Button6)

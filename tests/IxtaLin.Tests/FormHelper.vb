@@ -6,6 +6,15 @@ Module FormHelper
         Return form
     End Function
 
+    ' The collector type, a 7.5 kW source and a glycol (1: ethylene 30 %, 4: propylene 30 %).
+    Function OpenWithGlycol(ByVal collector As Integer, Optional ByVal glikol As Integer = 1) As Global.IxtaLin.IxtaLin
+        Dim form = OpenMainWindow()
+        form.ComboBox1.SelectedIndex = collector
+        form.moc_chl_pompy.Text = "7.5"
+        form.combo_glikol.SelectedIndex = glikol
+        Return form
+    End Function
+
     Sub Click(ByVal button As Button)
         GetType(Button).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
     End Sub

@@ -1,14 +1,6 @@
 ' Ethylene glycol 30 % (1048 kg/m³, 3.65 kJ/(kg K), 0.0000036 m²/s) with a 7.5 kW source.
 Public Class OporyTests
 
-    Private Function OpenWithGlycol(ByVal collector As Integer) As Global.IxtaLin.IxtaLin
-        Dim f = OpenMainWindow()
-        f.ComboBox1.SelectedIndex = collector
-        f.moc_chl_pompy.Text = "7.5"
-        f.combo_glikol.SelectedIndex = 1
-        Return f
-    End Function
-
     <Fact>
     Public Sub GlycolGivesItsDataFlowAndNumbersInTheMainTable()
         Using f = OpenWithGlycol(1)
