@@ -18,8 +18,8 @@ Partial Public Class IxtaLin
             dl_rur_rozejsc.Text = "0"
         End If
 
-        ' When none of these conditions hold, poj_glikolu_rury keeps its previous value here. The
-        ' radio-button handlers reset it to "0" instead.
+        ' When none of these conditions hold, poj_glikolu_rury is reset to "0", as in the
+        ' radio-button handlers.
         If ComboBox1.SelectedIndex = 1 And Val(dl_rur_rozejsc.Text) > 0 And RadioButton9.Checked Then
             If Not String.IsNullOrEmpty(glikol_rury40.Text) Then
 
@@ -38,6 +38,8 @@ Partial Public Class IxtaLin
 
                 poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury45.Text
             End If
+        Else
+            poj_glikolu_rury.Text = "0"
         End If
 
     End Sub
@@ -188,10 +190,9 @@ Partial Public Class IxtaLin
             Exit Sub
         End If
 
-        ' Val on opor_jedn_rury ignores a decimal comma ("1,5" becomes 1). The implicit conversion
-        ' in max_odl_odw_rury_TextChanged follows the culture, so the two paths can disagree.
+        ' A decimal comma in opor_jedn_rury is read as the point, so "1,5" counts as 1.5.
         If Val(max_odl_odw_rury.Text) > 0 Then
-            opor_rury_najniek.Text = max_odl_odw_rury.Text * Val(opor_jedn_rury.Text) * 2
+            opor_rury_najniek.Text = max_odl_odw_rury.Text * Val(Replace(opor_jedn_rury.Text, ",", ".")) * 2
 
         End If
     End Sub
@@ -352,12 +353,10 @@ Partial Public Class IxtaLin
     End Sub
 
     ''' <summary>
-    ''' Setting opory_inne_mh2o to "0" runs its TextChanged zero branch, when the text actually
-    ''' changes. That branch copies the Pa and kPa totals as they stand before the conversions
-    ''' further down update them.
+    ''' The extra resistance stays as typed. Its TextChanged handler runs once more at the end, so
+    ''' the totals with the extra follow the totals computed here.
     ''' </summary>
     Private Sub Button14_Click(sender As Object, e As EventArgs) Handles Button14.Click
-        opory_inne_mh2o.Text = "0"
         If ComboBox1.SelectedIndex = 0 Then
 
             glikol_pion.Text = "0"
@@ -396,9 +395,8 @@ Partial Public Class IxtaLin
             przeplyw_razem.Text = przeplyw_m3.Text * 1000
 
         End If
-        ' This copies the total without the extra volume. Its TextChanged then shows Button20 in
-        ' green.
-        glikol_razem_z_inne.Text = glikol_razem.Text
+        ' The total with the extra volume. Its TextChanged then shows Button20 in green.
+        glikol_razem_z_inne.Text = Val(glikol_razem.Text) + Val(Replace(poj_glikolu_inne.Text, ",", "."))
         wydruk_przeplyw_l.Text = przeplyw_razem.Text
         If przeplyw_razem.Text <> "" Then
 
@@ -407,7 +405,7 @@ Partial Public Class IxtaLin
         wydruk_mh2o.Text = opory_razem_mh2o.Text
         wydruk_pa.Text = opory_razem_pa.Text
         wydruk_kpa.Text = opory_razem_kpa.Text
-
+        opory_inne_mh2o_TextChanged(opory_inne_mh2o, EventArgs.Empty)
 
     End Sub
 
@@ -427,9 +425,8 @@ Partial Public Class IxtaLin
 
     Private Sub glikol_razem_TextChanged(sender As Object, e As EventArgs) Handles glikol_razem.TextChanged
         wydruk_ile_glikolu.Text = glikol_razem.Text
-        ' Val reads only "." as a decimal point, so an extra of "2,5" adds 2 here.
-        ' poj_glikolu_inne_TextChanged parses the same text by culture.
-        glikol_razem_z_inne.Text = Val(glikol_razem.Text) + Val(poj_glikolu_inne.Text)
+        ' The extra is typed with a decimal comma, which is read as the point: "2,5" adds 2.5.
+        glikol_razem_z_inne.Text = Val(glikol_razem.Text) + Val(Replace(poj_glikolu_inne.Text, ",", "."))
 
     End Sub
 
@@ -440,11 +437,10 @@ Partial Public Class IxtaLin
         liczba1 = poj_glikolu_inne.Text
         liczba2 = glikol_razem.Text
 
-        ' The added volume is used only when positive. Decimal.Parse of glikol_razem throws while
-        ' that total is still empty.
-        If Val(poj_glikolu_inne.Text) > 0 Then
-            glikol_razem_z_inne.Text = Decimal.Parse(liczba1) + Decimal.Parse(liczba2)
-        ElseIf Val(poj_glikolu_inne.Text) = 0 Then
+        ' The added volume is used only when positive; its decimal comma is read as the point.
+        If Val(Replace(liczba1, ",", ".")) > 0 Then
+            glikol_razem_z_inne.Text = Val(Replace(liczba1, ",", ".")) + Val(liczba2)
+        ElseIf Val(Replace(liczba1, ",", ".")) = 0 Then
             glikol_razem_z_inne.Text = glikol_razem.Text
         End If
     End Sub
@@ -455,16 +451,16 @@ Partial Public Class IxtaLin
         liczba1 = opory_inne_mh2o.Text
         liczba2 = opory_razem_mh2o.Text
 
-        ' An extra above zero is added to the current total and converted to Pa and kPa. Zero
-        ' instead recomputes the base totals and copies them unchanged.
-        If Val(opory_inne_mh2o.Text) > 0 Then
-            opory_razem_mh2o_z_inne.Text = Decimal.Parse(liczba2) + Decimal.Parse(liczba1)
+        ' An extra above zero (typed with a decimal comma) is added to the current total and
+        ' converted to Pa and kPa. Zero instead recomputes the base totals and copies them unchanged.
+        If Val(Replace(liczba1, ",", ".")) > 0 Then
+            opory_razem_mh2o_z_inne.Text = Val(liczba2) + Val(Replace(liczba1, ",", "."))
             opory_razem_pa_z_inne.Text = Math.Round(opory_razem_mh2o_z_inne.Text * 9806.65, 2)
             opory_razem_kpa_z_inne.Text = Math.Round(opory_razem_pa_z_inne.Text / 1000, 2)
             ' Overwrites the mbar value set in Button14_Click so that it includes the extra
             ' resistance.
             opory_razem_mbar.Text = Math.Round(opory_razem_mh2o_z_inne.Text * 1000, 0)
-        ElseIf Val(opory_inne_mh2o.Text) = 0 Then
+        ElseIf Val(Replace(liczba1, ",", ".")) = 0 Then
             opory_razem_mh2o_z_inne.Text = opory_razem_mh2o.Text
             opory_razem_pa_z_inne.Text = opory_razem_pa.Text
             opory_razem_kpa_z_inne.Text = opory_razem_kpa.Text

@@ -94,9 +94,7 @@ Partial Public Class IxtaLin
         bloon.Show(opor_75, rm.GetString("WybierzSrednice", System.Globalization.CultureInfo.CurrentUICulture), rm.GetString("Uwaga", System.Globalization.CultureInfo.CurrentUICulture), bloon.TipBackColour, bloon.TipTextColour, BalloonHelp.BalloonIcon.ShowInformation, 5000, 500, 500, True, True, True, True, False)
         bloon = Nothing
 
-        ' Any value in opory_inne_mh2o is overwritten with 0 on every recalculation.
-        opory_inne_mh2o.Text = "0"
-
+        ' The extra resistance in opory_inne_mh2o stays; the totals with it are refreshed at the end.
         ' Index 0 sums only the _poz fields. The fields used only by the other branch are zeroed
         ' so the printout carries no stale values.
         If ComboBox1.SelectedIndex = 0 Then
@@ -154,7 +152,7 @@ Partial Public Class IxtaLin
             przeplyw_razem.Text = CDbl(przeplyw_m3.Text) * 1000
         End If
 
-        glikol_razem_z_inne.Text = glikol_razem.Text
+        glikol_razem_z_inne.Text = Val(glikol_razem.Text) + Val(Replace(poj_glikolu_inne.Text, ",", "."))
 
         wydruk_przeplyw_l.Text = przeplyw_razem.Text
         If przeplyw_razem.Text <> "" Then
@@ -164,6 +162,7 @@ Partial Public Class IxtaLin
         wydruk_mh2o.Text = opory_razem_mh2o.Text
         wydruk_pa.Text = opory_razem_pa.Text
         wydruk_kpa.Text = opory_razem_kpa.Text
+        opory_inne_mh2o_TextChanged(opory_inne_mh2o, EventArgs.Empty)
 
     End Sub
 
@@ -171,8 +170,6 @@ Partial Public Class IxtaLin
     ''' Same body as opor_podl_mh20_Click, so changes to the totals logic must be made in both.
     ''' </summary>
     Private Sub opor_kolektora_mh2_poz_TextChanged(sender As Object, e As EventArgs) Handles opor_kolektora_mh2_poz.TextChanged
-
-        opory_inne_mh2o.Text = "0"
 
         If ComboBox1.SelectedIndex = 0 Then
 
@@ -217,7 +214,7 @@ Partial Public Class IxtaLin
             przeplyw_razem.Text = CDbl(przeplyw_m3.Text) * 1000
         End If
 
-        glikol_razem_z_inne.Text = glikol_razem.Text
+        glikol_razem_z_inne.Text = Val(glikol_razem.Text) + Val(Replace(poj_glikolu_inne.Text, ",", "."))
 
         wydruk_przeplyw_l.Text = przeplyw_razem.Text
         If przeplyw_razem.Text <> "" Then
@@ -226,6 +223,7 @@ Partial Public Class IxtaLin
         wydruk_mh2o.Text = opory_razem_mh2o.Text
         wydruk_pa.Text = opory_razem_pa.Text
         wydruk_kpa.Text = opory_razem_kpa.Text
+        opory_inne_mh2o_TextChanged(opory_inne_mh2o, EventArgs.Empty)
 
     End Sub
 
@@ -343,9 +341,8 @@ Partial Public Class IxtaLin
         Dim rm As New System.Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         Dim rs = rm.GetResourceSet(My.Application.UICulture, True, True)
 
-        ' This runs on every change, so the printed pipe type follows the box changed last,
-        ' whether it ended checked or not.
-        wydruk_typ_rury_rozejsc.Text = rm.GetString("TypRuryPre", System.Globalization.CultureInfo.CurrentUICulture)
+        ' The printed pipe type follows the box while it is checked; cleared, it prints none.
+        wydruk_typ_rury_rozejsc.Text = If(CheckBox1.Checked, rm.GetString("TypRuryPre", System.Globalization.CultureInfo.CurrentUICulture), "")
 
 
     End Sub
@@ -363,7 +360,7 @@ Partial Public Class IxtaLin
         Dim rm As New System.Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         Dim rs = rm.GetResourceSet(My.Application.UICulture, True, True)
 
-        wydruk_typ_rury_rozejsc.Text = rm.GetString("TypRuryNie", System.Globalization.CultureInfo.CurrentUICulture)
+        wydruk_typ_rury_rozejsc.Text = If(CheckBox2.Checked, rm.GetString("TypRuryNie", System.Globalization.CultureInfo.CurrentUICulture), "")
 
     End Sub
     ' The tab controls and ComboBox1 are owner-drawn (DrawMode in the designer): each tab or item shows its text.

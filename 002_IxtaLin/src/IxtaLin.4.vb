@@ -415,14 +415,14 @@ Partial Public Class IxtaLin
 
     Private Sub zwieksz_moc_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zwieksz_moc.TextChanged, norm_obc.TextChanged, zwieksz_moc_wod.TextChanged
 
-        ' Val reads only leading digits with "." as the decimal point, so it decides here whether
-        ' the extra power is added at all.
-        If Val(zwieksz_moc.Text) > 0 Then
-            Replace(zwieksz_moc.Text, ",", ".")
+        ' The extra power may be typed with a decimal comma, which is read as the point; Val then
+        ' decides whether the extra power is added at all.
+        Dim moc As String = Replace(zwieksz_moc.Text, ",", ".")
+        If Val(moc) > 0 Then
             Try
                 ' Total heating power = normative load + extra power + hot-water power, rounded to
                 ' 0.1, e.g. 8.4 + 1.0 + 1.2 = 10.6. Convert.ToDecimal uses the current culture.
-                Dim wynik As Decimal = Math.Round(Convert.ToDecimal(norm_obc.Text) + Convert.ToDecimal(zwieksz_moc.Text) + Val(zwieksz_moc_wod.Text), 1)
+                Dim wynik As Decimal = Math.Round(Convert.ToDecimal(norm_obc.Text) + Val(moc) + Val(zwieksz_moc_wod.Text), 1)
 
                 calk_moc_grz.Text = Format(wynik, "# ##0.0")
             Catch ex As Exception
@@ -449,7 +449,7 @@ Partial Public Class IxtaLin
     ''' </summary>
     Private Sub zwieksz_moc_wod_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles zwieksz_moc_wod.TextChanged
         Try
-            Dim wynik As Decimal = Math.Round(Convert.ToDecimal(norm_obc.Text) + Convert.ToDecimal(zwieksz_moc.Text) + Convert.ToDecimal(zwieksz_moc_wod.Text), 1)
+            Dim wynik As Decimal = Math.Round(Convert.ToDecimal(norm_obc.Text) + Convert.ToDecimal(Dc(zwieksz_moc.Text)) + Convert.ToDecimal(zwieksz_moc_wod.Text), 1)
 
             calk_moc_grz.Text = Format(wynik, "# ##0.0")
         Catch ex As Exception

@@ -82,7 +82,7 @@ Partial Public Class IxtaLin
                 ' 4 / 2 = 0.110.
                 przeplyw_ururka_pion.Text = Math.Round(Decimal.Parse(przeplyw_kgs.Text) / Val(il_odwiertow_pion.Text) / Val(il_ururka_pion.Text), 3)
                 ' Only the borehole count divides here, e.g. 0.877 / 4 = 0.219.
-                przeplyw_ururka_rury.Text = Math.Round(przeplyw_kgs.Text / il_odwiertow_rury.Text, 3)
+                przeplyw_ururka_rury.Text = Math.Round(przeplyw_kgs.Text / Val(il_odwiertow_rury.Text), 3)
 
                 Button14.PerformClick()
             Else
@@ -99,7 +99,7 @@ Partial Public Class IxtaLin
                 przeplyw_m3.Text = Math.Round(przeplyw_kg_ok.Text / Val(opory_glikol_gsr.Text), 3)
 
                 przeplyw_ururka_pion.Text = Math.Round(Decimal.Parse(przeplyw_kgs.Text) / Val(ile_obiegow.Text) / Val(il_ururka_pion.Text), 3)
-                przeplyw_ururka_rury.Text = Math.Round(przeplyw_kgs.Text / il_odwiertow_rury.Text, 3)
+                przeplyw_ururka_rury.Text = Math.Round(przeplyw_kgs.Text / Val(il_odwiertow_rury.Text), 3)
 
                 If opor_podl_mh20.Text <> "" And opor_kolektor_mh2o_pion.Text <> "" And opor_rury_mh2o.Text <> "" And glikol_poj.Text <> "" And glikol_pion.Text <> "" And poj_glikolu_rury.Text <> "" Then
                     opory_razem_mh2o.Text = Math.Round(Decimal.Parse(opor_podl_mh20.Text) + Decimal.Parse(opor_kolektor_mh2o_pion.Text) + Decimal.Parse(opor_rury_mh2o.Text), 2)
@@ -132,7 +132,7 @@ Partial Public Class IxtaLin
             przeplyw_m3.Text = Math.Round(przeplyw_kg_ok.Text / Val(opory_glikol_gsr.Text), 3)
 
             przeplyw_ururka_pion.Text = Math.Round(Decimal.Parse(przeplyw_kgs.Text) / Val(ile_obiegow.Text) / Val(il_ururka_pion.Text), 3)
-            przeplyw_ururka_rury.Text = Math.Round(przeplyw_kgs.Text / il_odwiertow_rury.Text, 3)
+            przeplyw_ururka_rury.Text = Math.Round(przeplyw_kgs.Text / Val(il_odwiertow_rury.Text), 3)
 
             If RadioButton9.Checked = True Then
                 opor_jedn_rury.Text = opor40_rury.Text
@@ -251,8 +251,8 @@ Partial Public Class IxtaLin
     Private Sub combo_glikol_SelectedIndexChanged(sender As Object, e As EventArgs) Handles combo_glikol.SelectedIndexChanged, opory_moc_chl.TextChanged, opory_roznica_temp.ValueChanged, wybor_sr_ururka_pion32.CheckedChanged, wybor_sr_ururka_pion40.CheckedChanged, wybor_sr_ururka_pion45.CheckedChanged
         If combo_glikol.SelectedIndex = -1 Then Exit Sub
         opory_glikol_gsr.Text = glikol_dane(combo_glikol.SelectedIndex, 0)
-        opory_glikol_ciep.Text = glikol_dane(combo_glikol.SelectedIndex, 1)
-        opory_glikol_lep.Text = glikol_dane(combo_glikol.SelectedIndex, 2)
+        opory_glikol_ciep.Text = glikol_dane(combo_glikol.SelectedIndex, 1).ToString(Globalization.CultureInfo.InvariantCulture)
+        opory_glikol_lep.Text = glikol_dane(combo_glikol.SelectedIndex, 2).ToString(Globalization.CultureInfo.InvariantCulture)
         If IsNumeric(opory_moc_chl.Text) Then check_podzial_instalacji_checked(sender, e)
     End Sub
 

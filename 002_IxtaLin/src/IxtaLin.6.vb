@@ -75,7 +75,7 @@ Partial Public Class IxtaLin
                 przeplyw_kg_ok.Text = Math.Round(przeplyw_kgs.Text * 3600, 1)
                 przeplyw_m3.Text = Math.Round(przeplyw_kg_ok.Text / Val(opory_glikol_gsr.Text), 3)
                 przeplyw_ururka_pion.Text = Math.Round(Convert.ToDouble(Decimal.Parse(przeplyw_kgs.Text)) / Val(ile_obiegow.Text) / Val(il_ururka_pion.Text), 3)
-                przeplyw_ururka_rury.Text = Math.Round(przeplyw_kgs.Text / il_odwiertow_rury.Text, 3)
+                przeplyw_ururka_rury.Text = Math.Round(przeplyw_kgs.Text / Val(il_odwiertow_rury.Text), 3)
 
                 If opor_podl_mh20.Text <> "" And opor_kolektor_mh2o_pion.Text <> "" And opor_rury_mh2o.Text <> "" And glikol_poj.Text <> "" And glikol_pion.Text <> "" And poj_glikolu_rury.Text <> "" Then
                     opory_razem_mh2o.Text = Math.Round(Decimal.Parse(opor_podl_mh20.Text) + Decimal.Parse(opor_kolektor_mh2o_pion.Text) + Decimal.Parse(opor_rury_mh2o.Text), 2)
@@ -247,17 +247,17 @@ Partial Public Class IxtaLin
             If Not String.IsNullOrEmpty(glikol_rury40.Text) Then
                 ' Header glycol is length × per-metre volume. An empty per-metre field leaves the
                 ' previous volume in place.
-                poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury40.Text
+                poj_glikolu_rury.Text = Val(dl_rur_rozejsc.Text) * glikol_rury40.Text
             End If
         ElseIf RadioButton12.Checked = True Then
             opor_jedn_rury.Text = opor45_rury.Text
             If Not String.IsNullOrEmpty(glikol_rury45.Text) Then
-                poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury45.Text
+                poj_glikolu_rury.Text = Val(dl_rur_rozejsc.Text) * glikol_rury45.Text
             End If
         ElseIf RadioButton10.Checked = True Then
             opor_jedn_rury.Text = opor50_rury.Text
             If Not String.IsNullOrEmpty(glikol_rury50.Text) Then
-                poj_glikolu_rury.Text = dl_rur_rozejsc.Text * glikol_rury50.Text
+                poj_glikolu_rury.Text = Val(dl_rur_rozejsc.Text) * glikol_rury50.Text
             End If
         End If
 
@@ -454,8 +454,6 @@ Partial Public Class IxtaLin
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Zwiekszanie i zmniejszanie temperatury miedzy domem
         'glikol - kolektor
-        opory_roznica_temp.Text = "3"
-
         If (Val(opory_roznica_temp.Text) = ("3")) Or (Val(opory_roznica_temp.Text) = ("5")) Then
             opory_roznica_temp.Text = Val(opory_roznica_temp.Text) + 1
         Else

@@ -142,13 +142,13 @@ Partial Public Class IxtaLin
         chrop_25.Text = value
         ' Cross-section area times 1000 gives the glycol volume in litres per metre of pipe: d =
         ' 0.0514 gives 2.08.
-        glikol25.Text = Math.Round((3.1459 * sr_wew25.Text ^ 2 / 4) * 1000, 2)
+        glikol25.Text = Math.Round((3.14159 * sr_wew25.Text ^ 2 / 4) * 1000, 2)
 
     End Sub
     Private Sub sr_wew32_TextChanged(sender As Object, e As EventArgs) Handles sr_wew32.TextChanged
         Dim value As Decimal = Math.Round(0.000001 / (sr_wew32.Text), 5)
         chrop_32.Text = value
-        glikol32.Text = Math.Round((3.1459 * sr_wew32.Text ^ 2 / 4) * 1000, 2)
+        glikol32.Text = Math.Round((3.14159 * sr_wew32.Text ^ 2 / 4) * 1000, 2)
 
 
     End Sub
@@ -157,7 +157,7 @@ Partial Public Class IxtaLin
         Dim value As Decimal = Math.Round(0.000001 / (sr_wew40.Text), 5)
         chrop_40.Text = value
 
-        glikol40.Text = Math.Round((3.1459 * sr_wew40.Text ^ 2 / 4) * 1000, 2)
+        glikol40.Text = Math.Round((3.14159 * sr_wew40.Text ^ 2 / 4) * 1000, 2)
 
     End Sub
     Private Sub sr_wew45_TextChanged(sender As Object, e As EventArgs) Handles sr_wew45.TextChanged
@@ -165,69 +165,69 @@ Partial Public Class IxtaLin
         Dim value As Decimal = Math.Round(0.000001 / (sr_wew45.Text), 5)
         chrop_45.Text = value
 
-        glikol45.Text = Math.Round((3.1459 * sr_wew45.Text ^ 2 / 4) * 1000, 2)
+        glikol45.Text = Math.Round((3.14159 * sr_wew45.Text ^ 2 / 4) * 1000, 2)
 
     End Sub
     Private Sub sr_wew50_TextChanged(sender As Object, e As EventArgs) Handles sr_wew50.TextChanged
 
         Dim value As Decimal = Math.Round(0.000001 / (sr_wew50.Text), 5)
         chrop_50.Text = value
-        glikol50.Text = Math.Round((3.1459 * sr_wew50.Text ^ 2 / 4) * 1000, 2)
+        glikol50.Text = Math.Round((3.14159 * sr_wew50.Text ^ 2 / 4) * 1000, 2)
 
     End Sub
     Private Sub sr_wew63_TextChanged(sender As Object, e As EventArgs) Handles sr_wew63.TextChanged
         Dim value As Decimal = Math.Round(0.000001 / (sr_wew63.Text), 5)
         chrop_63.Text = value
-        glikol63.Text = Math.Round((3.1459 * sr_wew63.Text ^ 2 / 4) * 1000, 2)
+        glikol63.Text = Math.Round((3.14159 * sr_wew63.Text ^ 2 / 4) * 1000, 2)
 
     End Sub
     Private Sub sr_wew75_TextChanged(sender As Object, e As EventArgs) Handles sr_wew75.TextChanged
         Dim value As Decimal = Math.Round(0.000001 / (sr_wew75.Text), 5)
         chrop_75.Text = value
-        glikol75.Text = Math.Round((3.1459 * sr_wew75.Text ^ 2 / 4) * 1000, 2)
+        glikol75.Text = Math.Round((3.14159 * sr_wew75.Text ^ 2 / 4) * 1000, 2)
 
     End Sub
     Private Sub sr_wew90_TextChanged(sender As Object, e As EventArgs) Handles sr_wew90.TextChanged
         Dim value As Decimal = Math.Round(0.000001 / (sr_wew90.Text), 5)
         chrop_90.Text = value
-        glikol90.Text = Math.Round((3.1459 * sr_wew90.Text ^ 2 / 4) * 1000, 2)
+        glikol90.Text = Math.Round((3.14159 * sr_wew90.Text ^ 2 / 4) * 1000, 2)
 
     End Sub
     Private Sub sr_wew110_TextChanged(sender As Object, e As EventArgs) Handles sr_wew110.TextChanged
         Dim value As Decimal = Math.Round(0.000001 / (sr_wew110.Text), 5)
         chrop_110.Text = value
-        glikol110.Text = Math.Round((3.1459 * sr_wew110.Text ^ 2 / 4) * 1000, 2)
+        glikol110.Text = Math.Round((3.14159 * sr_wew110.Text ^ 2 / 4) * 1000, 2)
 
 
     End Sub
     Private Sub sr_wew125_TextChanged(sender As Object, e As EventArgs) Handles sr_wew125.TextChanged
         Dim value As Decimal = Math.Round(0.000001 / (sr_wew125.Text), 5)
         chrop_125.Text = value
-        glikol125.Text = Math.Round((3.1459 * sr_wew125.Text ^ 2 / 4) * 1000, 2)
+        glikol125.Text = Math.Round((3.14159 * sr_wew125.Text ^ 2 / 4) * 1000, 2)
 
     End Sub
     Private Sub sr_wew140_TextChanged(sender As Object, e As EventArgs) Handles sr_wew140.TextChanged
         Dim value As Decimal = Math.Round(0.000001 / (sr_wew140.Text), 5)
         chrop_140.Text = value
-        glikol140.Text = Math.Round((3.1459 * sr_wew140.Text ^ 2 / 4) * 1000, 2)
+        glikol140.Text = Math.Round((3.14159 * sr_wew140.Text ^ 2 / 4) * 1000, 2)
 
     End Sub
     Private Sub sr_wew160_TextChanged(sender As Object, e As EventArgs) Handles sr_wew160.TextChanged
         Dim value As Decimal = Math.Round(0.000001 / (sr_wew160.Text), 5)
         chrop_160.Text = value
-        glikol160.Text = Math.Round((3.1459 * sr_wew160.Text ^ 2 / 4) * 1000, 2)
+        glikol160.Text = Math.Round((3.14159 * sr_wew160.Text ^ 2 / 4) * 1000, 2)
 
     End Sub
     Private Sub sr_wew180_TextChanged(sender As Object, e As EventArgs) Handles sr_wew180.TextChanged
         Dim value As Decimal = Math.Round(0.000001 / (sr_wew180.Text), 5)
         chrop_180.Text = value
-        glikol180.Text = Math.Round((3.1459 * sr_wew180.Text ^ 2 / 4) * 1000, 2)
+        glikol180.Text = Math.Round((3.14159 * sr_wew180.Text ^ 2 / 4) * 1000, 2)
 
     End Sub
     Private Sub sr_wew200_TextChanged(sender As Object, e As EventArgs) Handles sr_wew200.TextChanged
         Dim value As Decimal = Math.Round(0.000001 / (sr_wew200.Text), 5)
         chrop_200.Text = value
-        glikol200.Text = Math.Round((3.1459 * sr_wew200.Text ^ 2 / 4) * 1000, 2)
+        glikol200.Text = Math.Round((3.14159 * sr_wew200.Text ^ 2 / 4) * 1000, 2)
 
     End Sub
     Private Sub l25_TextChanged(sender As Object, e As EventArgs) Handles l25.TextChanged

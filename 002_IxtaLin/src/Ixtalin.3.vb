@@ -67,6 +67,7 @@ Partial Public Class IxtaLin
         ' overwrites. Save throws if the data folder is missing or not writable.
         myBmp.Save(scr_path & "IxtaLin_wydruk.bmp")
         gr_dest.Dispose()
+        myBmp.Dispose()
         myBmp = Nothing
     End Sub
 
@@ -109,6 +110,7 @@ Partial Public Class IxtaLin
 
         Panel1.BorderStyle = BorderStyle.None
         CaptureScreen()
+        Panel1.BorderStyle = BorderStyle.FixedSingle
 
         Cursor = Cursors.WaitCursor
 

@@ -44,10 +44,14 @@ Public Class mygroupbox
             textRectangle.Height = size.Height
 
             ' Vymazání oblasti obdélníku podle pozadí.
-            e.Graphics.FillRectangle(New SolidBrush(BackColor), textRectangle)
+            Using tlo As New SolidBrush(BackColor)
+                e.Graphics.FillRectangle(tlo, textRectangle)
+            End Using
 
             ' Vykreslení titulku GroupBoxu ikreslícím plátnem zadané barvy.
-            e.Graphics.DrawString(Text, Font, New SolidBrush(ForeColor), textRectangle)
+            Using pioro As New SolidBrush(ForeColor)
+                e.Graphics.DrawString(Text, Font, pioro, textRectangle)
+            End Using
         End Sub
 
     End Class
@@ -90,10 +94,14 @@ Public Class myGroupBox1
         textRectangle.Height = size.Height
 
         ' Vymazání oblasti obdélníku podle pozadí.
-        e.Graphics.FillRectangle(New SolidBrush(BackColor), textRectangle)
+        Using tlo As New SolidBrush(BackColor)
+            e.Graphics.FillRectangle(tlo, textRectangle)
+        End Using
 
         ' Vykreslení titulku GroupBoxu ikreslícím plátnem zadané barvy.
-        e.Graphics.DrawString(Text, Font, New SolidBrush(ForeColor), textRectangle)
+        Using pioro As New SolidBrush(ForeColor)
+            e.Graphics.DrawString(Text, Font, pioro, textRectangle)
+        End Using
     End Sub
 
 End Class

@@ -110,6 +110,8 @@ Public Class CalculationTests
             f.RadioButton12.Checked = True
             Assert.Equal("45x4.1", f.sr_rury_rozejsc.Text)
             Assert.Equal(f.opor45_rury.Text, f.opor_jedn_rury.Text)
+            f.sr_odl_odw_rury.Text = ""
+            Assert.Equal("0", f.poj_glikolu_rury.Text)
         End Using
     End Sub
 
@@ -125,6 +127,7 @@ Public Class CalculationTests
             Assert.Equal("4", f.podzial_il_odwiertow.Text)
             Assert.Equal("0.651", f.przeplyw_kgs.Text)
             f.check_podzial_instalacji.Checked = True
+            f.RadioButton10.Checked = True
             f.podzial_oblicz_dla_il_odwiertow.Text = "2"
             Assert.Equal("2", f.podzial_udzial_pompy.Text)
             Assert.Equal("3.8", f.opory_moc_dz_po_podziale.Text)
@@ -133,6 +136,12 @@ Public Class CalculationTests
             f.check_podzial_instalacji.Checked = False
             Assert.Equal("0.651", f.przeplyw_kgs.Text)
             Assert.Equal("4", f.il_odwiertow_pion.Text)
+            ' No circuit count: the flow stays that of the whole installation.
+            f.ile_obiegow.Text = ""
+            f.check_podzial_instalacji.Checked = True
+            f.podzial_oblicz_dla_il_odwiertow.Text = ""
+            f.check_podzial_instalacji.Checked = False
+            Assert.Equal("0.651", f.przeplyw_kgs.Text)
         End Using
     End Sub
 
@@ -146,13 +155,19 @@ Public Class CalculationTests
             Dim total As Decimal = CDec(f.opory_razem_mh2o.Text)
             Assert.Equal("0.1516", f.opor_rury_mh2o.Text)
             Assert.Equal(Math.Round(total * 9806.65D, 2), CDec(f.opory_razem_pa.Text))
-            f.opory_inne_mh2o.Text = "1.5"
+            f.opory_inne_mh2o.Text = "1,5"
             Assert.Equal(total + 1.5D, CDec(f.opory_razem_mh2o_z_inne.Text))
             Assert.Equal(Math.Round((total + 1.5D) * 1000), CDec(f.opory_razem_mbar.Text))
-            f.poj_glikolu_inne.Text = "20"
-            Assert.Equal(CDec(f.glikol_razem.Text) + 20, CDec(f.glikol_razem_z_inne.Text))
+            f.poj_glikolu_inne.Text = "2,5"
+            Assert.Equal(CDec(f.glikol_razem.Text) + 2.5D, CDec(f.glikol_razem_z_inne.Text))
+            ' Recalculating keeps both extras, and the printout shows the totals with them.
+            Click(f.Button14)
             Click(f.Button20)
             Assert.Same(f.tab_main_wydruk, f.TabControl1.SelectedTab)
+            Assert.Equal(total + 1.5D, CDec(f.wydruk_mh2o_inne.Text))
+            Assert.Equal(CDec(f.opory_razem_pa_z_inne.Text), CDec(f.wydruk_pa_inne.Text))
+            Assert.Equal(2, f.TableLayoutPanel28.GetColumn(f.wydruk_pa_inne))
+            Assert.Equal(CDec(f.glikol_razem.Text) + 2.5D, CDec(f.wydruk_ile_glikolu.Text))
         End Using
     End Sub
 
