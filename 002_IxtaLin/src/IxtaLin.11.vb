@@ -395,8 +395,9 @@ Partial Public Class IxtaLin
             przeplyw_razem.Text = przeplyw_m3.Text * 1000
 
         End If
-        ' The total with the extra volume. Its TextChanged then shows Button20 in green.
-        glikol_razem_z_inne.Text = Val(glikol_razem.Text) + Val(Replace(poj_glikolu_inne.Text, ",", "."))
+        ' The total with the extra volume; glikol_razem_z_inne's TextChanged then shows Button20
+        ' in green.
+        poj_glikolu_inne_TextChanged(poj_glikolu_inne, EventArgs.Empty)
         wydruk_przeplyw_l.Text = przeplyw_razem.Text
         If przeplyw_razem.Text <> "" Then
 

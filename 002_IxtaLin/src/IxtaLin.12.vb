@@ -152,7 +152,7 @@ Partial Public Class IxtaLin
             przeplyw_razem.Text = CDbl(przeplyw_m3.Text) * 1000
         End If
 
-        glikol_razem_z_inne.Text = Val(glikol_razem.Text) + Val(Replace(poj_glikolu_inne.Text, ",", "."))
+        poj_glikolu_inne_TextChanged(poj_glikolu_inne, EventArgs.Empty)
 
         wydruk_przeplyw_l.Text = przeplyw_razem.Text
         If przeplyw_razem.Text <> "" Then
@@ -214,7 +214,7 @@ Partial Public Class IxtaLin
             przeplyw_razem.Text = CDbl(przeplyw_m3.Text) * 1000
         End If
 
-        glikol_razem_z_inne.Text = Val(glikol_razem.Text) + Val(Replace(poj_glikolu_inne.Text, ",", "."))
+        poj_glikolu_inne_TextChanged(poj_glikolu_inne, EventArgs.Empty)
 
         wydruk_przeplyw_l.Text = przeplyw_razem.Text
         If przeplyw_razem.Text <> "" Then
