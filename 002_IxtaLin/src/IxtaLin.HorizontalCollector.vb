@@ -3,7 +3,7 @@ Imports System.Resources
 Partial Public Class IxtaLin
     Inherits Form
 
-    Private Sub gr_poz1_40_Click(sender As Object, e As EventArgs) Handles gr_poz1_40.TextChanged
+    Private Sub gr_poz1_40_TextChanged(sender As Object, e As EventArgs) Handles gr_poz1_40.TextChanged
         If ComboBox1.SelectedIndex = 0 And Val(opory_roznica_temp.Text) > 0 Then
             ' Outer diameter minus two wall thicknesses, divided by 1000 to turn millimetres into
             ' metres, so 32 and 2.9 give 0.0262. Writing the box fires its TextChanged handler,
@@ -20,7 +20,7 @@ Partial Public Class IxtaLin
         End If
     End Sub
 
-    Private Sub gr_poz1_45_Click(sender As Object, e As EventArgs) Handles gr_poz1_45.TextChanged
+    Private Sub gr_poz1_45_TextChanged(sender As Object, e As EventArgs) Handles gr_poz1_45.TextChanged
         If ComboBox1.SelectedIndex = 0 And Val(opory_roznica_temp.Text) > 0 Then
             sr_wew_poz45.Text = (sr_zew_poz45.Text - (2 * Val(gr_poz1_45.Text))) / 1000
         End If
@@ -31,7 +31,7 @@ Partial Public Class IxtaLin
         End If
     End Sub
 
-    Private Sub gr_poz1_50_Click(sender As Object, e As EventArgs) Handles gr_poz1_50.TextChanged
+    Private Sub gr_poz1_50_TextChanged(sender As Object, e As EventArgs) Handles gr_poz1_50.TextChanged
         If ComboBox1.SelectedIndex = 0 And Val(opory_roznica_temp.Text) > 0 Then
             sr_wew_poz50.Text = (sr_zew_poz50.Text - (2 * Val(gr_poz1_50.Text))) / 1000
         End If
@@ -47,7 +47,7 @@ Partial Public Class IxtaLin
     ''' is written before its velocity, so the roughness and diameter read later in the Reynolds and
     ''' friction handlers are already current.
     ''' </summary>
-    Private Sub przeplyw_kgs_poz_Click(sender As Object, e As EventArgs) Handles przeplyw_kgs_poz.TextChanged
+    Private Sub przeplyw_kgs_poz_TextChanged(sender As Object, e As EventArgs) Handles przeplyw_kgs_poz.TextChanged
         ' A positive value keeps the last factor of every velocity divisor below from being zero
         ' or negative.
         If Val(opory_glikol_gsr.Text) > 0 Then
@@ -122,7 +122,7 @@ Partial Public Class IxtaLin
     ''' Copies the per-metre loss of the selected size. Any other text leaves opor_jedn_poz
     ''' unchanged.
     ''' </summary>
-    Private Sub sr_rur_poz_Click(sender As Object, e As EventArgs) Handles sr_rur_poz.TextChanged
+    Private Sub sr_rur_poz_TextChanged(sender As Object, e As EventArgs) Handles sr_rur_poz.TextChanged
         Select Case sr_rur_poz.Text
             Case "25"
                 opor_jedn_poz.Text = opor_poz25.Text
@@ -268,25 +268,25 @@ Partial Public Class IxtaLin
         glikol_poz50.Text = Math.Round(((3.14159 * (sr_wew_poz50.Text ^ 2)) / 4) * 1000, 2)
     End Sub
 
-    Private Sub przepl_poz25_Click(sender As Object, e As EventArgs) Handles przepl_poz25.TextChanged
+    Private Sub przepl_poz25_TextChanged(sender As Object, e As EventArgs) Handles przepl_poz25.TextChanged
         ' Reynolds number, diameter × velocity / opory_glikol_lep, rounded to a whole number.
         ' Example: 0.0262 × 0.53 / 0.000005 ≈ 2777.
         re_poz25.Text = Math.Round(((sr_wew_poz25.Text * przepl_poz25.Text) / Val(opory_glikol_lep.Text)), 0)
     End Sub
 
-    Private Sub przepl_poz32_Click(sender As Object, e As EventArgs) Handles przepl_poz32.TextChanged
+    Private Sub przepl_poz32_TextChanged(sender As Object, e As EventArgs) Handles przepl_poz32.TextChanged
         re_poz32.Text = Math.Round(((sr_wew_poz32.Text * przepl_poz32.Text) / Val(opory_glikol_lep.Text)), 0)
     End Sub
 
-    Private Sub przepl_poz40_Click(sender As Object, e As EventArgs) Handles przepl_poz40.TextChanged
+    Private Sub przepl_poz40_TextChanged(sender As Object, e As EventArgs) Handles przepl_poz40.TextChanged
         re_poz40.Text = Math.Round(((sr_wew_poz40.Text * przepl_poz40.Text) / Val(opory_glikol_lep.Text)), 0)
     End Sub
 
-    Private Sub przepl_poz45_Click(sender As Object, e As EventArgs) Handles przepl_poz45.TextChanged
+    Private Sub przepl_poz45_TextChanged(sender As Object, e As EventArgs) Handles przepl_poz45.TextChanged
         re_poz45.Text = Math.Round(((sr_wew_poz45.Text * przepl_poz45.Text) / Val(opory_glikol_lep.Text)), 0)
     End Sub
 
-    Private Sub przepl_poz50_Click(sender As Object, e As EventArgs) Handles przepl_poz50.TextChanged
+    Private Sub przepl_poz50_TextChanged(sender As Object, e As EventArgs) Handles przepl_poz50.TextChanged
         re_poz50.Text = Math.Round(((sr_wew_poz50.Text * przepl_poz50.Text) / Val(opory_glikol_lep.Text)), 0)
     End Sub
 
@@ -350,34 +350,34 @@ Partial Public Class IxtaLin
     ''' Keeps opor_jedn_poz in step when the loss of the selected size is recomputed, not only when
     ''' the selection itself changes.
     ''' </summary>
-    Private Sub opor_poz25_Click(sender As Object, e As EventArgs) Handles opor_poz25.TextChanged
+    Private Sub opor_poz25_TextChanged(sender As Object, e As EventArgs) Handles opor_poz25.TextChanged
         If sr_rur_poz.Text = "25" Then
             opor_jedn_poz.Text = opor_poz25.Text
         End If
     End Sub
 
-    Private Sub opor_poz32_Click(sender As Object, e As EventArgs) Handles opor_poz32.TextChanged
+    Private Sub opor_poz32_TextChanged(sender As Object, e As EventArgs) Handles opor_poz32.TextChanged
         If sr_rur_poz.Text = "32" Then
             opor_jedn_poz.Text = opor_poz32.Text
         End If
     End Sub
-    Private Sub opor_poz40_Click(sender As Object, e As EventArgs) Handles opor_poz40.TextChanged
+    Private Sub opor_poz40_TextChanged(sender As Object, e As EventArgs) Handles opor_poz40.TextChanged
         If sr_rur_poz.Text = "40" Then
             opor_jedn_poz.Text = opor_poz40.Text
         End If
     End Sub
-    Private Sub opor_poz45_Click(sender As Object, e As EventArgs) Handles opor_poz45.TextChanged
+    Private Sub opor_poz45_TextChanged(sender As Object, e As EventArgs) Handles opor_poz45.TextChanged
         If sr_rur_poz.Text = "45" Then
             opor_jedn_poz.Text = opor_poz45.Text
         End If
     End Sub
-    Private Sub opor_poz50_Click(sender As Object, e As EventArgs) Handles opor_poz50.TextChanged
+    Private Sub opor_poz50_TextChanged(sender As Object, e As EventArgs) Handles opor_poz50.TextChanged
         If sr_rur_poz.Text = "50" Then
             opor_jedn_poz.Text = opor_poz50.Text
         End If
     End Sub
 
-    Private Sub opor_jedn_poz_Click(sender As Object, e As EventArgs) Handles opor_jedn_poz.TextChanged, dl_obiegu_poz.TextChanged
+    Private Sub opor_jedn_poz_TextChanged(sender As Object, e As EventArgs) Handles opor_jedn_poz.TextChanged, dl_obiegu_poz.TextChanged
         ' Loop length × loss per metre, rounded to a whole number. The space in the format is a
         ' literal before the last three digits, so 12345 shows as "12 345". Val reads an empty
         ' length as 0.

@@ -248,7 +248,7 @@ Partial Public Class IxtaLin
 
     ''' <summary>
     ''' U-tube rows: Reynolds number from the velocity, and loss per metre from the friction
-    ''' factor, as pr_przepl32_Click and l32_TextChanged do for the main line.
+    ''' factor, as pr_przepl32_TextChanged and l32_TextChanged do for the main line.
     ''' </summary>
     Private Sub pr_przepl_pion32_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl_pion32.TextChanged
         re_pion32.Text = Math.Round((sr_wew_pion32.Text * pr_przepl_pion32.Text) / Val(opory_glikol_lep.Text), 0)

@@ -64,7 +64,7 @@ Partial Public Class IxtaLin
     ''' <summary>
     ''' The Reynolds number and the velocity band are both derived from pr_przepl25.
     ''' </summary>
-    Private Sub pr_przepl25_Click(sender As Object, e As EventArgs) Handles pr_przepl25.TextChanged
+    Private Sub pr_przepl25_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl25.TextChanged
         ' A new manager is built on every change, reading "IxtaLin.Resources" from this
         ' assembly. The base name must match the embedded resource name. Otherwise GetString
         ' throws MissingManifestResourceException.
@@ -98,9 +98,9 @@ Partial Public Class IxtaLin
 
 
     ''' <summary>
-    ''' Same Reynolds formula, bands and labels as pr_przepl25_Click, using the 32 fields.
+    ''' Same Reynolds formula, bands and labels as pr_przepl25_TextChanged, using the 32 fields.
     ''' </summary>
-    Private Sub pr_przepl32_Click(sender As Object, e As EventArgs) Handles pr_przepl32.TextChanged
+    Private Sub pr_przepl32_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl32.TextChanged
         Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
         Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
         re32.Text = Math.Round((sr_wew32.Text * pr_przepl32.Text) / Val(opory_glikol_lep.Text), 0)
@@ -120,9 +120,9 @@ Partial Public Class IxtaLin
         End If
     End Sub
     ''' <summary>
-    ''' Same Reynolds formula, bands and labels as pr_przepl25_Click, using the 40 fields.
+    ''' Same Reynolds formula, bands and labels as pr_przepl25_TextChanged, using the 40 fields.
     ''' </summary>
-    Private Sub pr_przepl40_Click(sender As Object, e As EventArgs) Handles pr_przepl40.TextChanged
+    Private Sub pr_przepl40_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl40.TextChanged
         Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
         Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
         re40.Text = Math.Round((sr_wew40.Text * pr_przepl40.Text) / Val(opory_glikol_lep.Text), 0)
@@ -142,9 +142,9 @@ Partial Public Class IxtaLin
         End If
     End Sub
     ''' <summary>
-    ''' Same Reynolds formula, bands and labels as pr_przepl25_Click, using the 45 fields.
+    ''' Same Reynolds formula, bands and labels as pr_przepl25_TextChanged, using the 45 fields.
     ''' </summary>
-    Private Sub pr_przepl45_Click(sender As Object, e As EventArgs) Handles pr_przepl45.TextChanged
+    Private Sub pr_przepl45_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl45.TextChanged
         Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
         Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
         re45.Text = Math.Round((sr_wew45.Text * pr_przepl45.Text) / Val(opory_glikol_lep.Text), 0)
@@ -164,9 +164,9 @@ Partial Public Class IxtaLin
         End If
     End Sub
     ''' <summary>
-    ''' Same Reynolds formula, bands and labels as pr_przepl25_Click, using the 50 fields.
+    ''' Same Reynolds formula, bands and labels as pr_przepl25_TextChanged, using the 50 fields.
     ''' </summary>
-    Private Sub pr_przepl50_Click(sender As Object, e As EventArgs) Handles pr_przepl50.TextChanged
+    Private Sub pr_przepl50_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl50.TextChanged
         Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
         Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
         re50.Text = Math.Round((sr_wew50.Text * pr_przepl50.Text) / Val(opory_glikol_lep.Text), 0)
@@ -186,9 +186,9 @@ Partial Public Class IxtaLin
         End If
     End Sub
     ''' <summary>
-    ''' Same Reynolds formula, bands and labels as pr_przepl25_Click, using the 63 fields.
+    ''' Same Reynolds formula, bands and labels as pr_przepl25_TextChanged, using the 63 fields.
     ''' </summary>
-    Private Sub pr_przepl63_Click(sender As Object, e As EventArgs) Handles pr_przepl63.TextChanged
+    Private Sub pr_przepl63_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl63.TextChanged
         Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
         Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
         re63.Text = Math.Round((sr_wew63.Text * pr_przepl63.Text) / Val(opory_glikol_lep.Text), 0)
@@ -208,9 +208,9 @@ Partial Public Class IxtaLin
         End If
     End Sub
     ''' <summary>
-    ''' Same Reynolds formula, bands and labels as pr_przepl25_Click, using the 75 fields.
+    ''' Same Reynolds formula, bands and labels as pr_przepl25_TextChanged, using the 75 fields.
     ''' </summary>
-    Private Sub pr_przepl75_Click(sender As Object, e As EventArgs) Handles pr_przepl75.TextChanged
+    Private Sub pr_przepl75_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl75.TextChanged
         Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
         Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
         re75.Text = Math.Round((sr_wew75.Text * pr_przepl75.Text) / Val(opory_glikol_lep.Text), 0)
@@ -230,9 +230,9 @@ Partial Public Class IxtaLin
         End If
     End Sub
     ''' <summary>
-    ''' Same Reynolds formula, bands and labels as pr_przepl25_Click, using the 90 fields.
+    ''' Same Reynolds formula, bands and labels as pr_przepl25_TextChanged, using the 90 fields.
     ''' </summary>
-    Private Sub pr_przepl90_Click(sender As Object, e As EventArgs) Handles pr_przepl90.TextChanged
+    Private Sub pr_przepl90_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl90.TextChanged
         Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
         Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
         re90.Text = Math.Round((sr_wew90.Text * pr_przepl90.Text) / Val(opory_glikol_lep.Text), 0)
@@ -252,9 +252,9 @@ Partial Public Class IxtaLin
         End If
     End Sub
     ''' <summary>
-    ''' Same Reynolds formula, bands and labels as pr_przepl25_Click, using the 110 fields.
+    ''' Same Reynolds formula, bands and labels as pr_przepl25_TextChanged, using the 110 fields.
     ''' </summary>
-    Private Sub pr_przepl110_Click(sender As Object, e As EventArgs) Handles pr_przepl110.TextChanged
+    Private Sub pr_przepl110_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl110.TextChanged
         Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
         Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
         re110.Text = Math.Round((sr_wew110.Text * pr_przepl110.Text) / Val(opory_glikol_lep.Text), 0)
@@ -274,9 +274,9 @@ Partial Public Class IxtaLin
         End If
     End Sub
     ''' <summary>
-    ''' Same Reynolds formula, bands and labels as pr_przepl25_Click, using the 125 fields.
+    ''' Same Reynolds formula, bands and labels as pr_przepl25_TextChanged, using the 125 fields.
     ''' </summary>
-    Private Sub pr_przepl125_Click(sender As Object, e As EventArgs) Handles pr_przepl125.TextChanged
+    Private Sub pr_przepl125_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl125.TextChanged
         Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
         Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
         re125.Text = Math.Round((sr_wew125.Text * pr_przepl125.Text) / Val(opory_glikol_lep.Text), 0)
@@ -295,7 +295,7 @@ Partial Public Class IxtaLin
 
         End If
     End Sub
-    Private Sub pr_przepl140_Click(sender As Object, e As EventArgs) Handles pr_przepl140.TextChanged
+    Private Sub pr_przepl140_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl140.TextChanged
         Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
         Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
         re140.Text = Math.Round((sr_wew140.Text * pr_przepl140.Text) / Val(opory_glikol_lep.Text), 0)
@@ -314,7 +314,7 @@ Partial Public Class IxtaLin
 
         End If
     End Sub
-    Private Sub pr_przepl160_Click(sender As Object, e As EventArgs) Handles pr_przepl160.TextChanged
+    Private Sub pr_przepl160_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl160.TextChanged
         Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
         Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
         re160.Text = Math.Round((sr_wew160.Text * pr_przepl160.Text) / Val(opory_glikol_lep.Text), 0)
@@ -333,7 +333,7 @@ Partial Public Class IxtaLin
 
         End If
     End Sub
-    Private Sub pr_przepl180_Click(sender As Object, e As EventArgs) Handles pr_przepl180.TextChanged
+    Private Sub pr_przepl180_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl180.TextChanged
         Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
         Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
         re180.Text = Math.Round((sr_wew180.Text * pr_przepl180.Text) / Val(opory_glikol_lep.Text), 0)
@@ -352,7 +352,7 @@ Partial Public Class IxtaLin
 
         End If
     End Sub
-    Private Sub pr_przepl200_Click(sender As Object, e As EventArgs) Handles pr_przepl200.TextChanged
+    Private Sub pr_przepl200_TextChanged(sender As Object, e As EventArgs) Handles pr_przepl200.TextChanged
         Dim mngr As New Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly)
         Dim rst As Resources.ResourceSet = mngr.GetResourceSet(My.Application.UICulture, True, True)
         re200.Text = Math.Round((sr_wew200.Text * pr_przepl200.Text) / Val(opory_glikol_lep.Text), 0)

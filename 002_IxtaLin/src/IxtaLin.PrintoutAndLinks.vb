@@ -83,7 +83,7 @@ Partial Public Class IxtaLin
 
     End Sub
 
-    Private Sub opor_podl_mh20_Click(sender As Object, e As EventArgs) Handles opor_podl_mh20.TextChanged
+    Private Sub opor_podl_mh20_TextChanged(sender As Object, e As EventArgs) Handles opor_podl_mh20.TextChanged
 
         Dim rm As New System.Resources.ResourceManager("IxtaLin.Resources", System.Reflection.Assembly.GetExecutingAssembly())
         Dim rs = rm.GetResourceSet(My.Application.UICulture, True, True)
@@ -167,7 +167,7 @@ Partial Public Class IxtaLin
     End Sub
 
     ''' <summary>
-    ''' Same body as opor_podl_mh20_Click, so changes to the totals logic must be made in both.
+    ''' Same body as opor_podl_mh20_TextChanged, so changes to the totals logic must be made in both.
     ''' </summary>
     Private Sub opor_kolektora_mh2_poz_TextChanged(sender As Object, e As EventArgs) Handles opor_kolektora_mh2_poz.TextChanged
 

@@ -123,15 +123,15 @@ Partial Public Class IxtaLin
         End If
     End Sub
 
-    Private Sub opor40_rury_Click(sender As Object, e As EventArgs) Handles opor40_rury.TextChanged
+    Private Sub opor40_rury_TextChanged(sender As Object, e As EventArgs) Handles opor40_rury.TextChanged
         opor_jedn_rury.Text = opor40_rury.Text
     End Sub
 
-    Private Sub opor45_rury_Click(sender As Object, e As EventArgs) Handles opor45_rury.TextChanged
+    Private Sub opor45_rury_TextChanged(sender As Object, e As EventArgs) Handles opor45_rury.TextChanged
         opor_jedn_rury.Text = opor45_rury.Text
     End Sub
 
-    Private Sub opor50_rury_Click(sender As Object, e As EventArgs) Handles opor50_rury.TextChanged
+    Private Sub opor50_rury_TextChanged(sender As Object, e As EventArgs) Handles opor50_rury.TextChanged
         opor_jedn_rury.Text = opor50_rury.Text
 
     End Sub
@@ -140,21 +140,21 @@ Partial Public Class IxtaLin
     ''' Refreshes the size label only while the 40 size is selected, so editing another size's data
     ''' does not change the active choice.
     ''' </summary>
-    Private Sub gr_rury40_Click(sender As Object, e As EventArgs) Handles gr_rury40.TextChanged
+    Private Sub gr_rury40_TextChanged(sender As Object, e As EventArgs) Handles gr_rury40.TextChanged
         If RadioButton9.Checked = True Then
             sr_rury_rozejsc.Text = sr_rury40.Text & "x" & gr_rury40.Text
             opor_jedn_rury.Text = opor40_rury.Text
         End If
     End Sub
 
-    Private Sub gr_rury45_Click(sender As Object, e As EventArgs) Handles gr_rury45.TextChanged
+    Private Sub gr_rury45_TextChanged(sender As Object, e As EventArgs) Handles gr_rury45.TextChanged
         If RadioButton12.Checked = True Then
             sr_rury_rozejsc.Text = sr_rury45.Text & "x" & gr_rury45.Text
             opor_jedn_rury.Text = opor45_rury.Text
         End If
     End Sub
 
-    Private Sub gr_rury50_Click(sender As Object, e As EventArgs) Handles gr_rury50.TextChanged
+    Private Sub gr_rury50_TextChanged(sender As Object, e As EventArgs) Handles gr_rury50.TextChanged
         If RadioButton10.Checked = True Then
             sr_rury_rozejsc.Text = sr_rury50.Text & "x" & gr_rury50.Text
             opor_jedn_rury.Text = opor50_rury.Text
@@ -183,7 +183,7 @@ Partial Public Class IxtaLin
         End If
     End Sub
 
-    Private Sub opor_jedn_rury_Click(sender As Object, e As EventArgs) Handles opor_jedn_rury.TextChanged
+    Private Sub opor_jedn_rury_TextChanged(sender As Object, e As EventArgs) Handles opor_jedn_rury.TextChanged
         ' Mode 0 has no connecting-pipe resistance, so it is forced to "0".
         If ComboBox1.SelectedIndex = 0 Then
             opor_rury_najniek.Text = "0"
@@ -201,7 +201,7 @@ Partial Public Class IxtaLin
     ''' Writing "0" into this box from its own TextChanged raises the event once more. The second
     ''' pass sees the same text, so Text does not change again and the recursion stops.
     ''' </summary>
-    Private Sub opor_rury_najniek_Click(sender As Object, e As EventArgs) Handles opor_rury_najniek.TextChanged
+    Private Sub opor_rury_najniek_TextChanged(sender As Object, e As EventArgs) Handles opor_rury_najniek.TextChanged
 
         If ComboBox1.SelectedIndex = 0 Then
             opor_rury_najniek.Text = "0"
@@ -213,11 +213,11 @@ Partial Public Class IxtaLin
 
     End Sub
 
-    Private Sub dl_rur_rozejsc_Click(sender As Object, e As EventArgs) Handles dl_rur_rozejsc.TextChanged
+    Private Sub dl_rur_rozejsc_TextChanged(sender As Object, e As EventArgs) Handles dl_rur_rozejsc.TextChanged
         wydruk_dl_rur_rozejsc_rozdz.Text = dl_rur_rozejsc.Text
     End Sub
 
-    Private Sub glikol_inne_TextChanged(sender As Object, e As KeyPressEventArgs) Handles poj_glikolu_inne.KeyPress
+    Private Sub poj_glikolu_inne_KeyPress(sender As Object, e As KeyPressEventArgs) Handles poj_glikolu_inne.KeyPress
         Dim Pozycja As Integer
         Dim tekst As String = poj_glikolu_inne.Text
         Pozycja = InStr(1, tekst, ",")
@@ -328,7 +328,7 @@ Partial Public Class IxtaLin
         If Val(opor_ururka_pion.Text) > 0 Then poj_glikolu_rury_TextChanged(sender, e)
     End Sub
 
-    Private Sub opory_inne_mh2o_TextChanged(sender As Object, e As KeyPressEventArgs) Handles opory_inne_mh2o.KeyPress
+    Private Sub opory_inne_mh2o_KeyPress(sender As Object, e As KeyPressEventArgs) Handles opory_inne_mh2o.KeyPress
         Dim Pozycja As Integer
         Dim tekst As String = opory_inne_mh2o.Text
         Pozycja = InStr(1, tekst, ",")
