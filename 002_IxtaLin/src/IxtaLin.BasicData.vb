@@ -40,7 +40,7 @@ Partial Public Class IxtaLin
                 ' Mass flow in kg/s is power / (specific heat × temperature difference). For
                 ' example, 10 / (3.8 × 3) = 0.877. The difference is passed through CStr, so it
                 ' goes back through string-to-number conversion under the current culture.
-                przeplyw_kgs.Text = Math.Round(Convert.ToDouble(Decimal.Parse(opory_moc_dz_po_podziale.Text)) / (Val(opory_glikol_ciep.Text) * CStr(opory_roznica_temp.Value)), 3)
+                przeplyw_kgs.Text = Math.Round(Convert.ToDouble(Decimal.Parse(opory_moc_dz_po_podziale.Text)) / (Val(opory_glikol_ciep.Text) * CDbl(opory_roznica_temp.Value)), 3)
                 ' kg/s × 3600 gives kg/h. For example, 0.877 × 3600 = 3157.2.
                 przeplyw_kg_ok.Text = Math.Round(przeplyw_kgs.Text * 3600, 1)
                 ' kg/h divided by glycol density gives m3/h. For example, 3157.2 / 1050 = 3.007.
@@ -71,7 +71,7 @@ Partial Public Class IxtaLin
                 opory_moc_dz_po_podziale.Text = opory_moc_dz.Text
 
                 przeplyw_l.Text = Math.Round(przeplyw_m3.Text * 1000 / 3600, 3)
-                przeplyw_kgs.Text = Math.Round(Convert.ToDouble(Decimal.Parse(opory_moc_dz.Text)) / (Val(opory_glikol_ciep.Text) * CStr(opory_roznica_temp.Value)), 3)
+                przeplyw_kgs.Text = Math.Round(Convert.ToDouble(Decimal.Parse(opory_moc_dz.Text)) / (Val(opory_glikol_ciep.Text) * CDbl(opory_roznica_temp.Value)), 3)
                 przeplyw_kg_ok.Text = Math.Round(przeplyw_kgs.Text * 3600, 1)
                 przeplyw_m3.Text = Math.Round(przeplyw_kg_ok.Text / Val(opory_glikol_gsr.Text), 3)
                 przeplyw_ururka_pion.Text = Math.Round(Convert.ToDouble(Decimal.Parse(przeplyw_kgs.Text)) / Val(ile_obiegow.Text) / Val(il_ururka_pion.Text), 3)
@@ -337,7 +337,7 @@ Partial Public Class IxtaLin
             ' Cooling power is heating power × (1 − 1/COP). For example, 10 × (1 − 1/4) = 7.50.
             ' With COP empty, non-numeric or ≤ 0, the previous value stays and is still copied
             ' below.
-            calk_moc_chl.Text = Math.Round((Convert.ToDouble(Decimal.Parse(calk_moc_grz.Text)) * CStr(Decimal.One - Decimal.Parse(CStr(Decimal.One / Decimal.Parse(cop_podst.Text))))), 2)
+            calk_moc_chl.Text = Math.Round((Convert.ToDouble(Decimal.Parse(calk_moc_grz.Text)) * (Decimal.One - Decimal.One / Decimal.Parse(cop_podst.Text))), 2)
         End If
         calk_moc_chl_poz.Text = calk_moc_chl.Text
     End Sub
@@ -354,7 +354,7 @@ Partial Public Class IxtaLin
         ' handler.
         If (IsNumeric(cop_podst.Text)) And (Val(cop_podst.Text) > 0) And IsNumeric(calk_moc_grz.Text) Then
 
-            calk_moc_chl.Text = Math.Round((Convert.ToDouble(Decimal.Parse(calk_moc_grz.Text)) * CStr(Decimal.One - Decimal.Parse(CStr(Decimal.One / Decimal.Parse(cop_podst.Text))))), 2)
+            calk_moc_chl.Text = Math.Round((Convert.ToDouble(Decimal.Parse(calk_moc_grz.Text)) * (Decimal.One - Decimal.One / Decimal.Parse(cop_podst.Text))), 2)
 
         End If
         calk_moc_chl_poz.Text = calk_moc_chl.Text

@@ -58,7 +58,7 @@ Partial Public Class IxtaLin
         ' The bitmap is sized to the panel's DisplayRectangle, so it covers the full scrollable
         ' area and not only the visible part. The device context must be released before the
         ' Graphics object is used again or disposed.
-        SendMessage(Panel1.Handle, &H317, dc1, 54)
+        SendMessage(Panel1.Handle, &H317, dc1, EDrawingOptions.PRF_NONCLIENT Or EDrawingOptions.PRF_CLIENT Or EDrawingOptions.PRF_CHILDREN Or EDrawingOptions.PRF_OWNED)
         gr_dest.ReleaseHdc(dc1)
 
         Dim scr_path As String = Application.StartupPath + "/data/"

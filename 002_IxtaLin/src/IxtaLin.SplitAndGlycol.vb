@@ -72,7 +72,7 @@ Partial Public Class IxtaLin
                 przeplyw_l.Text = Math.Round(przeplyw_m3.Text * 1000 / 3600, 3)
                 ' Mass flow is duty divided by heat capacity times temperature difference, e.g. 10
                 ' / (3.8 × 3) = 0.877. Val returns 0 for empty or non-numeric text.
-                przeplyw_kgs.Text = Math.Round(Decimal.Parse(opory_moc_dz_po_podziale.Text) / (Val(opory_glikol_ciep.Text) * CDbl(CStr(opory_roznica_temp.Value))), 3)
+                przeplyw_kgs.Text = Math.Round(Decimal.Parse(opory_moc_dz_po_podziale.Text) / (Val(opory_glikol_ciep.Text) * CDbl(opory_roznica_temp.Value)), 3)
                 ' Per hour, e.g. 0.877 × 3600 = 3157.2.
                 przeplyw_kg_ok.Text = Math.Round(przeplyw_kgs.Text * 3600, 1)
                 ' Divided by density, e.g. 3157.2 / 1050 = 3.007.
@@ -94,7 +94,7 @@ Partial Public Class IxtaLin
                 'opory_moc_dz_po_podziale - w tym przypadku miejsce na zapamiętanie wartości
                 opory_moc_dz_po_podziale.Text = opory_moc_dz.Text
                 przeplyw_l.Text = Math.Round(przeplyw_m3.Text * 1000 / 3600, 3)
-                przeplyw_kgs.Text = Math.Round(Decimal.Parse(opory_moc_dz.Text) / (Val(opory_glikol_ciep.Text) * CDbl(CStr(opory_roznica_temp.Value))), 3)
+                przeplyw_kgs.Text = Math.Round(Decimal.Parse(opory_moc_dz.Text) / (Val(opory_glikol_ciep.Text) * CDbl(opory_roznica_temp.Value)), 3)
                 przeplyw_kg_ok.Text = Math.Round(przeplyw_kgs.Text * 3600, 1)
                 przeplyw_m3.Text = Math.Round(przeplyw_kg_ok.Text / Val(opory_glikol_gsr.Text), 3)
 
@@ -127,7 +127,7 @@ Partial Public Class IxtaLin
             podzial_il_odwiertow.Text = ile_obiegow.Text
 
             przeplyw_l.Text = Math.Round(przeplyw_m3.Text * 1000 / 3600, 3)
-            przeplyw_kgs.Text = Math.Round(Decimal.Parse(opory_moc_dz.Text) / (Val(opory_glikol_ciep.Text) * CDbl(CStr(opory_roznica_temp.Value))), 3)
+            przeplyw_kgs.Text = Math.Round(Decimal.Parse(opory_moc_dz.Text) / (Val(opory_glikol_ciep.Text) * CDbl(opory_roznica_temp.Value)), 3)
             przeplyw_kg_ok.Text = Math.Round(przeplyw_kgs.Text * 3600, 1)
             przeplyw_m3.Text = Math.Round(przeplyw_kg_ok.Text / Val(opory_glikol_gsr.Text), 3)
 
