@@ -16,12 +16,6 @@ Imports print
 Partial Public Class IxtaLin
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
-
-#End Region
-
-
 #Region "Misc"
     Public Function Dc(ByVal num As String)
 
